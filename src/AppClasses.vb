@@ -29,7 +29,7 @@ Public Class Users
 
     Private _ID As System.Guid
 
-    Private _CompanyID As [Long]
+    Private _CompanyID As Long
 
     Private _FormatID As [Int32]
 
@@ -186,11 +186,11 @@ Public Class Users
     End Property
 
     <Column(Storage:="_CompanyID")> _
-    Public Property CompanyID() As [Long]
+    Public Property CompanyID() As Long
         Get
             Return Me._CompanyID
         End Get
-        Set(ByVal value As [Long])
+        Set(ByVal value As Long)
             If ((Me._CompanyID = value) _
                         = False) Then
                 Me._CompanyID = value
