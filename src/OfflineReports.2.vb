@@ -229,7 +229,7 @@ Partial Public Class OfflineReports
                     ' ReportParameter row. LastSentDate stays empty, so the report is retried.
                     Dim errordetail As New Info(Now.ToString + "  Report Selection Error " + ex.Message + ex.InnerException.Message)
                     Dim error1 As ReportParameter = (From rep In db.ReportParameters
-                                                     Where rep.ID = dr("ID")).First
+                                                     Where rep.ID = CInt(dr("ID"))).First
                     error1.ErrorDetail = Now() + " " + ex.Message + ex.InnerException.Message
                     db.SubmitChanges()
 
@@ -341,7 +341,7 @@ LetscontinueEmail:
                             ' stored or neither is, so a report is never marked sent without
                             ' its email.
                             Dim error1 As ReportParameter = (From rep In db.ReportParameters
-                                                             Where rep.ID = dr("ID")).First
+                                                             Where rep.ID = CInt(dr("ID"))).First
                             error1.LastSentDate = Now
                             db.SubmitChanges()
 

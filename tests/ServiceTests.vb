@@ -1,0 +1,51 @@
+Imports System.Data.SqlClient
+Imports System.Reflection
+Imports CUBEOfflineReports
+
+''' <summary>The service as mono-service runs it: OnStart, the timer's tick and OnStop.</summary>
+Public Class HostedService
+    Inherits OfflineReports
+
+    Public Sub Start()
+        OnStart(New String() {})
+    End Sub
+
+    Public Sub [Stop]()
+        OnStop()
+    End Sub
+
+    Public Sub Tick()
+        tCheck_Tick(Nothing, EventArgs.Empty)
+    End Sub
+
+    Public ReadOnly Property Timer As Timers.Timer
+        Get
+            Return DirectCast(GetType(OfflineReports).GetField("_tCheck", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Me), Timers.Timer)
+        End Get
+    End Property
+
+End Class
+
+<Collection("stand-in")>
+Public Class ServiceTests
+    Inherits ReportTestBase
+
+    Public Sub New(ByVal standIn As StandIn)
+        MyBase.New(standIn)
+    End Sub
+
+    <Fact>
+    Public Sub StartRunsTheDueReportsAndSetsTheTimerFromTimerInterval()
+        Dim id As Integer = AddReport("Error Log", 1)
+        AddError(1, "disk full")
+        Using service As New HostedService
+            service.Start()
+            Assert.Equal(15 * 60000.0, service.Timer.Interval)
+            Assert.True(service.Timer.Enabled)
+            service.Stop()
+            Assert.False(service.Timer.Enabled)
+        End Using
+        AssertSent(id)
+    End Sub
+
+End Class
