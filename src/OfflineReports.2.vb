@@ -178,7 +178,7 @@ Partial Public Class OfflineReports
 
                         Case "Inactive Users"
                             Try
-                                ErrorData = GetInactive(dr("StartDate"), CType(dr("EndDate"), Date).AddDays(1), dr("CompanyID"), dr("SubCompanies"), dr("UserID"))
+                                ErrorData = GetInactive(dr("StartDate"), CType(dr("EndDate"), Date).AddDays(1), dr("CompanyID"), dr("SubCompanies"), dr("UserID").ToString)
                                 ErrorData.TableName = "Inactive"
                                 viewer.LocalReport.ReportPath = ReportFilesPath + "Report_Inactive.rdlc"
                                 viewer.LocalReport.DataSources.Add(New ReportDataSource("dsReports_Users", ErrorData))

@@ -389,10 +389,10 @@ AS
 WITH Tree AS (SELECT ID FROM Company WHERE ID = @CompanyID UNION ALL SELECT c.ID FROM Company c JOIN Tree t ON c.ParentID = t.ID)
 SELECT u.Userid AS UserID, u.Firstname, u.Surname, u.Reference, u.Fax, u.Phone, u.CreatedBy, u.UpdatedBy, u.DateUpdated, m.CreateDate,
     u.CompanyID, u.FormatID, u.Deleted, u.SendLoginDetails, u.NumberBank, a.UserName AS Username, m.Password AS password, c.Name, m.Email,
-    (SELECT COUNT(*) FROM aspnet_UsersInRoles ur JOIN aspnet_Roles r ON r.RoleId = ur.RoleId WHERE ur.UserId = u.Userid AND r.RoleName = 'Inbound') AS Inbound,
-    (SELECT COUNT(*) FROM aspnet_UsersInRoles ur JOIN aspnet_Roles r ON r.RoleId = ur.RoleId WHERE ur.UserId = u.Userid AND r.RoleName = 'Outbound') AS Outbound,
-    (SELECT COUNT(*) FROM aspnet_UsersInRoles ur JOIN aspnet_Roles r ON r.RoleId = ur.RoleId WHERE ur.UserId = u.Userid AND r.RoleName = 'BulkFax') AS BulkFax,
-    (SELECT COUNT(*) FROM aspnet_UsersInRoles ur JOIN aspnet_Roles r ON r.RoleId = ur.RoleId WHERE ur.UserId = u.Userid AND r.RoleName = 'Administrators') AS Administrators
+    CONVERT(INT, (SELECT COUNT(*) FROM aspnet_UsersInRoles ur JOIN aspnet_Roles r ON r.RoleId = ur.RoleId WHERE ur.UserId = u.Userid AND r.RoleName = 'Inbound')) AS Inbound,
+    CONVERT(INT, (SELECT COUNT(*) FROM aspnet_UsersInRoles ur JOIN aspnet_Roles r ON r.RoleId = ur.RoleId WHERE ur.UserId = u.Userid AND r.RoleName = 'Outbound')) AS Outbound,
+    CONVERT(INT, (SELECT COUNT(*) FROM aspnet_UsersInRoles ur JOIN aspnet_Roles r ON r.RoleId = ur.RoleId WHERE ur.UserId = u.Userid AND r.RoleName = 'BulkFax')) AS BulkFax,
+    CONVERT(INT, (SELECT COUNT(*) FROM aspnet_UsersInRoles ur JOIN aspnet_Roles r ON r.RoleId = ur.RoleId WHERE ur.UserId = u.Userid AND r.RoleName = 'Administrators')) AS Administrators
 FROM UserData u JOIN Tree t ON t.ID = u.CompanyID JOIN Company c ON c.ID = u.CompanyID
 JOIN aspnet_Users a ON a.UserId = u.Userid JOIN aspnet_Membership m ON m.UserId = u.Userid
 GO
@@ -401,10 +401,10 @@ CREATE PROCEDURE [dbo].[GetUsersByCompanyWithAccountTypes] @CompanyID INT
 AS
 SELECT u.Userid, u.Firstname, u.Surname, u.Reference, u.Fax, u.Phone, u.CreatedBy, u.UpdatedBy, u.DateUpdated, m.CreateDate,
     u.CompanyID, u.FormatID, u.Deleted, u.SendLoginDetails, u.NumberBank, a.UserName, m.Password, c.Name, m.Email,
-    (SELECT COUNT(*) FROM aspnet_UsersInRoles ur JOIN aspnet_Roles r ON r.RoleId = ur.RoleId WHERE ur.UserId = u.Userid AND r.RoleName = 'Inbound') AS Inbound,
-    (SELECT COUNT(*) FROM aspnet_UsersInRoles ur JOIN aspnet_Roles r ON r.RoleId = ur.RoleId WHERE ur.UserId = u.Userid AND r.RoleName = 'Outbound') AS Outbound,
-    (SELECT COUNT(*) FROM aspnet_UsersInRoles ur JOIN aspnet_Roles r ON r.RoleId = ur.RoleId WHERE ur.UserId = u.Userid AND r.RoleName = 'BulkFax') AS BulkFax,
-    (SELECT COUNT(*) FROM aspnet_UsersInRoles ur JOIN aspnet_Roles r ON r.RoleId = ur.RoleId WHERE ur.UserId = u.Userid AND r.RoleName = 'Administrators') AS Administrators
+    CONVERT(INT, (SELECT COUNT(*) FROM aspnet_UsersInRoles ur JOIN aspnet_Roles r ON r.RoleId = ur.RoleId WHERE ur.UserId = u.Userid AND r.RoleName = 'Inbound')) AS Inbound,
+    CONVERT(INT, (SELECT COUNT(*) FROM aspnet_UsersInRoles ur JOIN aspnet_Roles r ON r.RoleId = ur.RoleId WHERE ur.UserId = u.Userid AND r.RoleName = 'Outbound')) AS Outbound,
+    CONVERT(INT, (SELECT COUNT(*) FROM aspnet_UsersInRoles ur JOIN aspnet_Roles r ON r.RoleId = ur.RoleId WHERE ur.UserId = u.Userid AND r.RoleName = 'BulkFax')) AS BulkFax,
+    CONVERT(INT, (SELECT COUNT(*) FROM aspnet_UsersInRoles ur JOIN aspnet_Roles r ON r.RoleId = ur.RoleId WHERE ur.UserId = u.Userid AND r.RoleName = 'Administrators')) AS Administrators
 FROM UserData u JOIN Company c ON c.ID = u.CompanyID
 JOIN aspnet_Users a ON a.UserId = u.Userid JOIN aspnet_Membership m ON m.UserId = u.Userid
 WHERE u.CompanyID = @CompanyID

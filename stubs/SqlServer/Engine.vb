@@ -53,9 +53,12 @@ Public Class Engine
         Me.db = db
         connection = New SqliteConnection("Data Source=" & db.Path & ";Version=3;")
         connection.Open()
-        Using pragma As New SqliteCommand("PRAGMA journal_mode=WAL; PRAGMA busy_timeout=20000;", connection)
-            pragma.ExecuteNonQuery()
-        End Using
+        Execute("PRAGMA busy_timeout=20000")
+    End Sub
+
+    ' Lets readers go on while a transaction writes; the mode stays with the file.
+    Public Sub UseWriteAheadLog()
+        Execute("PRAGMA journal_mode=WAL")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -19,6 +19,7 @@ Module Program
             Dim parts = load.Split({"="c}, 2)
             Dim db = Database.Open(parts(0), loaded.Add(parts(0)))
             Using session As New Engine(db)
+                session.UseWriteAheadLog()
                 session.RunScript(File.ReadAllText(parts(1)))
             End Using
             Console.WriteLine("loaded " & parts(1) & " into " & parts(0))

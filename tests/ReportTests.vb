@@ -1,0 +1,153 @@
+Imports System.Data.SqlClient
+Imports CUBEOfflineReports
+
+''' <summary>Each report type through RunReports, as the service runs it.</summary>
+<Collection("stand-in")>
+Public Class ReportTests
+    Inherits ReportTestBase
+
+    Public Sub New(ByVal standIn As StandIn)
+        MyBase.New(standIn)
+        StandIn.Execute("INSERT INTO ProductType (Name) VALUES ('Fax')")
+        StandIn.Execute("INSERT INTO CommissionType (Name) VALUES ('Percentage')")
+        StandIn.Execute("INSERT INTO Status (ID, Status) VALUES (1, 'Sent')")
+        For Each id In {1, 11, 16}
+            StandIn.Execute("INSERT INTO Product (ID, Name, ProductTypeID, CommissionTypeID) VALUES (@id, @name, 1, 1)", New SqlParameter("@id", id), New SqlParameter("@name", "P" & id))
+            StandIn.Execute("INSERT INTO ProductLevel (ProductID, LevelID, Commission, SubCommission) VALUES (@id, 1, 0.2, 0.1)", New SqlParameter("@id", id))
+        Next
+    End Sub
+
+    Private Shared Function Run(ByVal id As Integer) As List(Of List(Of String))
+        Call New OfflineReports().RunReports()
+        Dim email As DataRow = AssertSent(id)
+        Assert.Equal("CUBE Offline Reports - Acme - ACME", email("Subject"))
+        Assert.StartsWith("Please find attached", CStr(email("BodyText")))
+        Return Sheet(email)
+    End Function
+
+    Private Shared Sub AddUser(ByVal name As String, ByVal approved As Boolean, ByVal ParamArray roles As String())
+        Dim user As Guid = Guid.NewGuid()
+        StandIn.Execute("INSERT INTO UserData (Userid, Firstname, Surname, Phone, Fax, Username, CompanyID, Promotions) VALUES (@u, @n, 'Doe', '021', '0860001', @n, 1, 0)", New SqlParameter("@u", user), New SqlParameter("@n", name))
+        StandIn.Execute("INSERT INTO aspnet_Users (ApplicationId, UserId, UserName, LoweredUserName, IsAnonymous, LastActivityDate) VALUES (@u, @u, @n, @n, 0, @d)", New SqlParameter("@u", user), New SqlParameter("@n", name), New SqlParameter("@d", StartDate))
+        StandIn.Execute("INSERT INTO aspnet_Membership (ApplicationId, UserId, Password, PasswordFormat, PasswordSalt, Email, IsApproved, IsLockedOut, CreateDate, LastLoginDate, LastPasswordChangedDate, LastLockoutDate, FailedPasswordAttemptCount, FailedPasswordAttemptWindowStart, FailedPasswordAnswerAttemptCount, FailedPasswordAnswerAttemptWindowStart) " &
+                        "VALUES (@u, @u, 'secret', 0, '', 'jane@acme.test', @a, 0, @d, @d, @d, @d, 0, @d, 0, @d)", New SqlParameter("@u", user), New SqlParameter("@a", approved), New SqlParameter("@d", StartDate))
+        For Each role In roles
+            AddRole(user, role)
+        Next
+    End Sub
+
+    Private Shared Sub AddRole(ByVal user As Guid, ByVal role As String)
+        Dim roleId As Guid = Guid.NewGuid()
+        StandIn.Execute("INSERT INTO aspnet_Roles (RoleId, RoleName) VALUES (@r, @n)", New SqlParameter("@r", roleId), New SqlParameter("@n", role))
+        StandIn.Execute("INSERT INTO aspnet_UsersInRoles (UserId, RoleId) VALUES (@u, @r)", New SqlParameter("@u", user), New SqlParameter("@r", roleId))
+    End Sub
+
+    <Fact>
+    Public Sub BillingChargesTheMinimumPerMemberAndTheUsageAboveIt()
+        Using rightFax As New SqlConnection(New SqlConnectionStringBuilder(StandIn.Cube) With {.InitialCatalog = "RightFax"}.ConnectionString),
+              cmd As New SqlCommand("DELETE FROM Users; DELETE FROM Groups; INSERT INTO Groups (handle, GroupID) VALUES ('h1', 'ACME'); " &
+                                    "INSERT INTO Users (UserID, GroupID) VALUES ('u1', 'h1'); INSERT INTO Users (UserID, GroupID) VALUES ('u2', 'h1')", rightFax)
+            rightFax.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+        AddFax(1, 1, False, 3, 25D)
+        Dim rows = Run(AddReport("Billing", 1))
+        Assert.Equal({"Company", "Description", "Cost"}, rows(0))
+        Assert.Equal({"ACME", "Minimum Billing", "20.00"}, rows(1))
+        Assert.Equal({"ACME", "Usage", "5.00"}, rows(2))
+    End Sub
+
+    <Fact>
+    Public Sub UsageListsEachFaxOfTheCompany()
+        AddFax(1, 1, False, 3, 2.5D)
+        AddFax(2, 1, False, 4, 2.5D, "SUB")
+        Dim rows = Run(AddReport("Usage by company", 1))
+        Assert.Equal(2, rows.Count)
+        Assert.Equal("Acme", rows(1)(0))
+    End Sub
+
+    <Fact>
+    Public Sub UsageWithSubCompaniesTakesTheirFaxesToo()
+        AddFax(1, 1, False, 3, 2.5D)
+        AddFax(2, 1, False, 4, 2.5D, "SUB")
+        Dim rows = Run(AddReport("Usage by company", 1, subCompanies:=True))
+        Assert.Equal(3, rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub InboundSplitsReceivedMinutesByProduct()
+        AddFax(1, 11, True, 7, 1D)
+        AddFax(1, 11, False, 9, 1D)
+        Dim rows = Run(AddReport("Inbound minutes", 1))
+        Assert.Equal(2, rows.Count)
+        Assert.Equal("7", rows(1)(rows(0).IndexOf("_087Minutes")))
+        Assert.Equal("0", rows(1)(rows(0).IndexOf("_086Minutes")))
+    End Sub
+
+    <Fact>
+    Public Sub OutboundSplitsSentMinutesByProduct()
+        AddFax(1, 16, False, 6, 1D)
+        Dim rows = Run(AddReport("Outbound minutes", 1))
+        Assert.Equal(2, rows.Count)
+        Assert.Equal("6", rows(1)(rows(0).IndexOf("InternationalMinutes")))
+    End Sub
+
+    <Fact>
+    Public Sub AgentCommissionHasOwnAndSubCommissionLines()
+        StandIn.Execute("UPDATE Company SET DateCreated = @d", New SqlParameter("@d", New Date(2020, 1, 1)))
+        AddFax(1, 1, False, 10, 1D)
+        AddFax(2, 1, False, 20, 1D, "SUB")
+        Dim rows = Run(AddReport("Agent Commission", 1))
+        Assert.Contains(rows, Function(r) r.Contains("Own Commission"))
+    End Sub
+
+    <Fact>
+    Public Sub SalesPersonCommissionSumsRevenuePerCompanyAndProduct()
+        StandIn.Execute("INSERT INTO SalesPerson (Name) VALUES ('Sam')")
+        StandIn.Execute("UPDATE Company SET SalesPersonID = 1, Target = 100")
+        AddFax(1, 1, False, 10, 20D)
+        AddFax(1, 1, False, 5, 20D)
+        Dim rows = Run(AddReport("Sales Person Commission", 1))
+        Assert.Equal({"Sam", "Acme", "2026-12", "P1", "15", "4", "40.0000", "100", "2"}, rows(1))
+    End Sub
+
+    <Fact>
+    Public Sub UserListShowsCredentialsOnlyToAdministrators()
+        AddUser("jane", True, "Inbound")
+        Dim rows = Run(AddReport("User list", 1))
+        Assert.Equal("", rows(1)(rows(0).IndexOf("Username")))
+        Assert.Equal("True", rows(1)(rows(0).IndexOf("Inbound")))
+        StandIn.Execute("DELETE FROM ScheduledEmails")
+        AddRole(Requester, "PrirenexAdministrators")
+        rows = Run(AddReport("User list", 1, subCompanies:=True))
+        Assert.Equal("jane", rows(1)(rows(0).IndexOf("Username")))
+        Assert.Equal("secret", rows(1)(rows(0).IndexOf("Password")))
+    End Sub
+
+    <Fact>
+    Public Sub InactiveUsersListsOnlyUnapprovedUsers()
+        AddUser("jane", True)
+        AddUser("joe", False)
+        Dim rows = Run(AddReport("Inactive Users", 1))
+        Assert.Equal(2, rows.Count)
+        Assert.Equal("joe Doe", rows(1)(rows(0).IndexOf("Name")))
+    End Sub
+
+    <Fact>
+    Public Sub ErrorLogWithSubCompaniesTakesTheirErrors()
+        AddError(1, "disk full")
+        AddError(2, "line busy")
+        Dim rows = Run(AddReport("Error Log", 1, subCompanies:=True))
+        Assert.Equal(3, rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ItemizedBillingListsEachFaxWithItsPrice()
+        AddFax(1, 1, False, 3, 4.5D)
+        Dim rows = Run(AddReport("Itemized Billing", 1))
+        Assert.Equal(2, rows.Count)
+        Assert.Equal("4.5000", rows(1)(rows(0).IndexOf("Price")))
+        Assert.Equal("Reseller", rows(1)(rows(0).IndexOf("CompanyTypeName")))
+    End Sub
+
+End Class
