@@ -26,15 +26,13 @@ Public Class BLOBManager
             Dim pArray As Array = ReadFileAsByteArray(filePath)
             Dim command As SqlCommand
             Dim cn As SqlConnection
-            For index As Integer = 1 To pArray.Length
                 cn = New SqlConnection(connectionString)
                 command = New SqlCommand("INSERT INTO BLOBS (ID, [BLOB]) VALUES (@BLOBID, @pArray)", cn)
                 command.Parameters.Add("@BLOBID", SqlDbType.Int).Value = blobid
-                command.Parameters.Add("@pArray", SqlDbType.Image).Value = pArray(0)
+                command.Parameters.Add("@pArray", SqlDbType.Image).Value = pArray
                 cn.Open()
                 command.ExecuteNonQuery()
                 cn.Close()
-            Next
 
         Catch ex As Exception
 
@@ -60,7 +58,7 @@ Public Class BLOBManager
         ReadFileAsByteArray = buffer                'The RHS ByteArray to return
         Try
             Do While totBytes > 0
-                n = objBR.Read(buffer, 0, chunksize)
+                n = objBR.Read(buffer, CInt(buffer.Length - totBytes), CInt(Math.Min(chunksize, totBytes)))
                 totBytes = totBytes - n
             Loop
         Finally

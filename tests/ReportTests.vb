@@ -150,4 +150,54 @@ Public Class ReportTests
         Assert.Equal("Reseller", rows(1)(rows(0).IndexOf("CompanyTypeName")))
     End Sub
 
+    <Fact>
+    Public Sub CallRecordsAreWrittenAsCsv()
+        AddError(1, "disk full")
+        Dim path As String = CStr(AssertSent(AddReportAndRun("Error Log", callRecords:=True))("FilePath"))
+        Assert.EndsWith(".csv", path)
+        Assert.StartsWith("""Date"",""Description"",""User""", File.ReadAllLines(path.Replace("\", "/"))(0))
+    End Sub
+
+    <Fact>
+    Public Sub AFileAtTheSizeLimitIsZipped()
+        StandIn.Execute("UPDATE Settings_Global SET ReportFileSizeLimit = 1")
+        AddError(1, New String("x"c, 1100000))
+        Dim path As String = CStr(AssertSent(AddReportAndRun("Error Log"))("FilePath")).Replace("\", "/")
+        Assert.EndsWith(".zip", path)
+        Using zip As New ICSharpCode.SharpZipLib.Zip.ZipFile(path)
+            Assert.EndsWith(".xls", zip(0).Name)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AZipStillAtTheLimitIsLeftOnTheWebsite()
+        StandIn.Execute("UPDATE Settings_Global SET ReportFileSizeLimit = 0")
+        AddError(1, "disk full")
+        Dim email As DataRow = AssertSent(AddReportAndRun("Error Log"))
+        Assert.Contains("was too big to email", CStr(email("BodyText")))
+        Assert.Equal("", email("FilePath"))
+        Assert.Single(Directory.GetFiles(Path.Combine(StandIn.ReportsFolder, Requester.ToString), "*.zip"))
+    End Sub
+
+    <Fact>
+    Public Sub NoRowsSendTheNoRecordsEmailWithoutAFile()
+        Dim email As DataRow = AssertSent(AddReportAndRun("Error Log"))
+        Assert.StartsWith("No records found for ""Error Log""", CStr(email("BodyText")))
+        Assert.Equal("", email("FilePath"))
+    End Sub
+
+    <Fact>
+    Public Sub AReportWhoseDataFailsGetsNoEmailAndIsRetried()
+        StandIn.Execute("UPDATE Company SET LevelID = 99, DateCreated = @d", New SqlParameter("@d", New Date(2020, 1, 1)))
+        Dim id As Integer = AddReportAndRun("Agent Commission")
+        Assert.Equal(0, StandIn.Query("SELECT * FROM ScheduledEmails").Rows.Count)
+        Assert.True(IsDBNull(StandIn.Query("SELECT LastSentDate FROM ReportParameters WHERE ID = @id", New SqlParameter("@id", id)).Rows(0)(0)))
+    End Sub
+
+    Private Shared Function AddReportAndRun(ByVal type As String, Optional ByVal callRecords As Boolean = False) As Integer
+        Dim id As Integer = AddReport(type, 1, callRecords:=callRecords)
+        Call New OfflineReports().RunReports()
+        Return id
+    End Function
+
 End Class

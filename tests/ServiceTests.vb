@@ -48,4 +48,16 @@ Public Class ServiceTests
         AssertSent(id)
     End Sub
 
+    <Fact>
+    Public Sub TickRunsTheDueReportsAndStartsTheTimerAgain()
+        Using service As New HostedService
+            service.CrankTimer()
+            Dim id As Integer = AddReport("Error Log", 1)
+            service.Tick()
+            AssertSent(id)
+            Assert.True(service.Timer.Enabled)
+            service.Stop()
+        End Using
+    End Sub
+
 End Class
