@@ -25,6 +25,19 @@ Public Class ReportTests
         Return Sheet(email)
     End Function
 
+    ''' <summary>Members of the group code in the RightFax database.</summary>
+    Private Shared Sub AddMembers(ByVal groupCode As String, ByVal count As Integer)
+        Using rightFax As New SqlConnection(New SqlConnectionStringBuilder(StandIn.Cube) With {.InitialCatalog = "RightFax"}.ConnectionString)
+            rightFax.Open()
+            For Each statement In {"DELETE FROM Users", "DELETE FROM Groups", "INSERT INTO Groups (handle, GroupID) VALUES ('h1', @group)"}.Concat(Enumerable.Range(1, count).Select(Function(i) "INSERT INTO Users (UserID, GroupID) VALUES ('u" & i & "', 'h1')"))
+                Using cmd As New SqlCommand(statement, rightFax)
+                    cmd.Parameters.AddWithValue("@group", groupCode)
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+    End Sub
+
     Private Shared Sub AddUser(ByVal name As String, ByVal approved As Boolean, ByVal ParamArray roles As String())
         Dim user As Guid = Guid.NewGuid()
         StandIn.Execute("INSERT INTO UserData (Userid, Firstname, Surname, Phone, Fax, Username, CompanyID, Promotions) VALUES (@u, @n, 'Doe', '021', '0860001', @n, 1, 0)", New SqlParameter("@u", user), New SqlParameter("@n", name))
@@ -44,17 +57,33 @@ Public Class ReportTests
 
     <Fact>
     Public Sub BillingChargesTheMinimumPerMemberAndTheUsageAboveIt()
-        Using rightFax As New SqlConnection(New SqlConnectionStringBuilder(StandIn.Cube) With {.InitialCatalog = "RightFax"}.ConnectionString),
-              cmd As New SqlCommand("DELETE FROM Users; DELETE FROM Groups; INSERT INTO Groups (handle, GroupID) VALUES ('h1', 'ACME'); " &
-                                    "INSERT INTO Users (UserID, GroupID) VALUES ('u1', 'h1'); INSERT INTO Users (UserID, GroupID) VALUES ('u2', 'h1')", rightFax)
-            rightFax.Open()
-            cmd.ExecuteNonQuery()
-        End Using
+        AddMembers("ACME", 2)
         AddFax(1, 1, False, 3, 25D)
         Dim rows = Run(AddReport("Billing", 1))
         Assert.Equal({"Company", "Description", "Cost"}, rows(0))
         Assert.Equal({"ACME", "Minimum Billing", "20.00"}, rows(1))
         Assert.Equal({"ACME", "Usage", "5.00"}, rows(2))
+    End Sub
+
+    <Fact>
+    Public Sub BillingWithoutAMinimumTakesTheTierOfTheMemberCount()
+        StandIn.Execute("INSERT INTO MinimumBilling (MinMembers, MaxMembers, Price) VALUES (0, 5, 7)")
+        AddMembers("SUB", 3)
+        Dim id As Integer = AddReport("Billing", 2)
+        Call New OfflineReports().RunReports()
+        Assert.Equal({"SUB", "Minimum Billing", "21.00"}, Sheet(AssertSent(id))(1))
+    End Sub
+
+    <Theory>
+    <InlineData("Inbound minutes", 2)>
+    <InlineData("Outbound minutes", 2)>
+    <InlineData("Itemized Billing", 4)>
+    Public Sub SubCompaniesAddTheirFaxes(ByVal type As String, ByVal faxes As Integer)
+        For Each company In {1, 2}
+            AddFax(company, 1, True, 3, 1D)
+            AddFax(company, 1, False, 3, 1D)
+        Next
+        Assert.Equal(faxes + 1, Run(AddReport(type, 1, subCompanies:=True)).Count)
     End Sub
 
     <Fact>
@@ -98,7 +127,8 @@ Public Class ReportTests
         AddFax(1, 1, False, 10, 1D)
         AddFax(2, 1, False, 20, 1D, "SUB")
         Dim rows = Run(AddReport("Agent Commission", 1))
-        Assert.Contains(rows, Function(r) r.Contains("Own Commission"))
+        Dim lines = rows.Skip(1).Select(Function(r) r(rows(0).IndexOf("Name")) & "/" & r(rows(0).IndexOf("CompanyName")) & "/" & r(rows(0).IndexOf("Minutes"))).OrderBy(Function(l) l)
+        Assert.Equal({"Acme/Own Commission/10", "Acme/Sub-Commission/20", "Sub/Own Commission/20"}, lines)
     End Sub
 
     <Fact>

@@ -10,7 +10,7 @@ Public Class HostedService
         OnStart(New String() {})
     End Sub
 
-    Public Sub [Stop]()
+    Public Sub StopService()
         OnStop()
     End Sub
 
@@ -42,7 +42,7 @@ Public Class ServiceTests
             service.Start()
             Assert.Equal(15 * 60000.0, service.Timer.Interval)
             Assert.True(service.Timer.Enabled)
-            service.Stop()
+            service.StopService()
             Assert.False(service.Timer.Enabled)
         End Using
         AssertSent(id)
@@ -56,7 +56,7 @@ Public Class ServiceTests
             service.Tick()
             AssertSent(id)
             Assert.True(service.Timer.Enabled)
-            service.Stop()
+            service.StopService()
         End Using
     End Sub
 
