@@ -60,6 +60,7 @@ Public Class StandIn
     Public Sub Dispose() Implements IDisposable.Dispose
         server.Kill()
         server.WaitForExit()
+        Directory.Delete(Root, True)
     End Sub
 
 End Class
