@@ -42,6 +42,8 @@ End Class
 Public Class Engine
     Implements IDisposable
 
+    ' A T-SQL string literal, quotes doubled inside.
+    Private Const StringLiteral As String = "'(?:[^']|'')*'"
     Private ReadOnly db As Database
     Private ReadOnly connection As SqliteConnection
     Private transaction As SqliteTransaction
@@ -233,7 +235,7 @@ Public Class Engine
     Private Sub Query(ByVal statement As String, ByVal values As Dictionary(Of String, Object), ByVal results As List(Of Result))
         Dim sql As String = Translate(statement)
         Using cmd As New SqliteCommand(sql, connection, transaction)
-            For Each name In Regex.Matches(Regex.Replace(sql, "'(?:[^']|'')*'", "''"), "@\w+").Cast(Of Match).Select(Function(x) x.Value).Distinct(StringComparer.OrdinalIgnoreCase)
+            For Each name In Regex.Matches(Regex.Replace(sql, StringLiteral, "''"), "@\w+").Cast(Of Match).Select(Function(x) x.Value).Distinct(StringComparer.OrdinalIgnoreCase)
                 If Not values.ContainsKey(name) Then Throw New InvalidOperationException("Must declare the scalar variable """ & name & """.")
                 cmd.Parameters.AddWithValue(name, ToSqlite(values(name)))
             Next
@@ -269,7 +271,7 @@ Public Class Engine
     ' The T-SQL subset this program and LINQ to SQL send, in SQLite's dialect.
     Private Function Translate(ByVal sql As String) As String
         Dim strings As New List(Of String)
-        sql = Regex.Replace(sql, "N?'(?:[^']|'')*'", Function(m)
+        sql = Regex.Replace(sql, "N?" & StringLiteral, Function(m)
                                                           strings.Add(m.Value.Substring(m.Value.IndexOf("'"c)))
                                                           Return ChrW(1) & (strings.Count - 1) & ChrW(1)
                                                       End Function)
@@ -350,7 +352,7 @@ Public Class Engine
 
     ' The items of a statement's first top-level SELECT list, or Nothing.
     Private Shared Function SelectList(ByVal statement As String) As List(Of String)
-        Dim clean As String = Regex.Replace(statement, "'(?:[^']|'')*'", Function(m) New String("x"c, m.Length))
+        Dim clean As String = Regex.Replace(statement, StringLiteral, Function(m) New String("x"c, m.Length))
         Dim depth As Integer = 0
         Dim start As Integer = -1
         For i As Integer = 0 To clean.Length - 1

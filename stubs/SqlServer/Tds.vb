@@ -24,7 +24,7 @@ End Class
 Public Class TdsWriter
 
     Private ReadOnly data As New MemoryStream
-    Private Shared ReadOnly Collation As Byte() = {&H9, &H4, &HD0, &H0, &H34}
+    Public Shared ReadOnly Collation As Byte() = {&H9, &H4, &HD0, &H0, &H34}
     Private Shared ReadOnly Epoch As New Date(1900, 1, 1)
 
     Public ReadOnly Property Length As Integer

@@ -7,7 +7,6 @@ Public Class TdsSession
     Private ReadOnly client As TcpClient
     Private ReadOnly stream As NetworkStream
     Private engine As Engine
-    Private Shared ReadOnly Collation As Byte() = {&H9, &H4, &HD0, &H0, &H34}
 
     Public Sub New(ByVal client As TcpClient)
         Me.client = client
@@ -93,7 +92,7 @@ Public Class TdsSession
         Dim env As New TdsWriter
         env.Byte(1) : env.BVarChar(name) : env.BVarChar("master")
         reply.Byte(&HE3) : reply.WriteUShort(env.Length) : reply.Bytes(env.ToArray())
-        reply.Byte(&HE3) : reply.WriteUShort(8) : reply.Byte(7) : reply.Byte(5) : reply.Bytes(Collation) : reply.Byte(0)
+        reply.Byte(&HE3) : reply.WriteUShort(8) : reply.Byte(7) : reply.Byte(5) : reply.Bytes(TdsWriter.Collation) : reply.Byte(0)
         Dim ack As New TdsWriter
         ack.Byte(1) : ack.Bytes({&H74, 0, 0, 4}) : ack.BVarChar("Microsoft SQL Server") : ack.Bytes({10, 50, 6, 64})
         reply.Byte(&HAD) : reply.WriteUShort(ack.Length) : reply.Bytes(ack.ToArray())
