@@ -13,7 +13,7 @@ Public Class Database
     Public ReadOnly Property Procedures As New Dictionary(Of String, Procedure)(StringComparer.OrdinalIgnoreCase)
     ' Table name to its IDENTITY column.
     Public ReadOnly Property Identities As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
-    ' Column name to its declared T-SQL type, over every table.
+    ' Column name to its declared T-SQL type, over every table, and table.column to its own.
     Public ReadOnly Property ColumnTypes As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
 
     Public Shared Function Open(ByVal name As String, ByVal fresh As Boolean) As Database
@@ -44,6 +44,8 @@ Public Class Engine
 
     ' A T-SQL string literal, quotes doubled inside.
     Private Const StringLiteral As String = "'(?:[^']|'')*'"
+    ' What follows a line break that ends a statement: a blank line, or the next statement's first word.
+    Private Shared ReadOnly StatementStart As New Regex("\G([ \t\r]*\n|\s*(INSERT|UPDATE|DELETE|CREATE|EXEC)\b)", RegexOptions.IgnoreCase)
     Private ReadOnly db As Database
     Private ReadOnly connection As SqliteConnection
     Private transaction As SqliteTransaction
@@ -215,6 +217,7 @@ Public Class Engine
             End If
             Dim tsqlType As String = type & size
             If Not db.ColumnTypes.ContainsKey(m.Groups(1).Value) Then db.ColumnTypes(m.Groups(1).Value) = tsqlType
+            db.ColumnTypes(table & "." & m.Groups(1).Value) = tsqlType
             Dim collate As String = If(MapType(tsqlType).StartsWith("NVARCHAR"), " COLLATE NOCASE", "")
             definitions.Add("[" & m.Groups(1).Value & "] " & tsqlType & collate & " " & rest)
         Next
@@ -233,7 +236,7 @@ Public Class Engine
     End Sub
 
     Private Sub Query(ByVal statement As String, ByVal values As Dictionary(Of String, Object), ByVal results As List(Of Result))
-        Dim sql As String = Translate(statement)
+        Dim sql As String = Translate(TypeLiterals(statement, values))
         Using cmd As New SqliteCommand(sql, connection, transaction)
             For Each name In Regex.Matches(Regex.Replace(sql, StringLiteral, "''"), "@\w+").Cast(Of Match).Select(Function(x) x.Value).Distinct(StringComparer.OrdinalIgnoreCase)
                 If Not values.ContainsKey(name) Then Throw New InvalidOperationException("Must declare the scalar variable """ & name & """.")
@@ -267,6 +270,36 @@ Public Class Engine
             End Using
         End If
     End Sub
+
+    ' A string literal that INSERT ... (columns) VALUES or UPDATE ... SET stores into a column becomes a
+    ' parameter of the column's type, so it is stored in the one form a parameter of that type takes.
+    Private Function TypeLiterals(ByVal statement As String, ByRef values As Dictionary(Of String, Object)) As String
+        Dim insert As Match = Regex.Match(statement, "^INSERT\s+INTO\s+([\[\]\w.]+)\s*\(([^)]*)\)\s*VALUES\s*(.*)$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+        Dim update As Match = Regex.Match(statement, "^UPDATE\s+([\[\]\w.]+)\s+SET\s+(.*)$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+        If Not insert.Success AndAlso Not update.Success Then Return statement
+        Dim given As Dictionary(Of String, Object) = values
+        Dim typed As New Dictionary(Of String, Object)(values, StringComparer.OrdinalIgnoreCase)
+        Dim table As String = PlainName(If(insert.Success, insert, update).Groups(1).Value)
+        Dim bind = Function(column As String, item As String) As String
+                       Dim type As String = Nothing
+                       If Not Regex.IsMatch(item.Trim(), "^N?" & StringLiteral & "$", RegexOptions.IgnoreCase) OrElse
+                          Not db.ColumnTypes.TryGetValue(table & "." & column.Trim().Trim("["c, "]"c), type) Then Return item
+                       Dim name As String = "@literal" & typed.Count
+                       typed(name) = Coerce(Literal(item.Trim(), given), MapType(type))
+                       Return name
+                   End Function
+        If insert.Success Then
+            Dim columns As List(Of String) = SplitTopLevel(insert.Groups(2).Value, False, ","c)
+            Dim rows = SplitTopLevel(insert.Groups(3).Value, False, ","c).Select(Function(row) row.Trim()).
+                Select(Function(row) "(" & String.Join(", ", SplitTopLevel(row.Substring(1, row.Length - 2), False, ","c).Select(Function(item, i) bind(columns(i), item))) & ")")
+            statement = statement.Substring(0, insert.Groups(3).Index) & String.Join(", ", rows)
+        Else
+            statement = statement.Substring(0, update.Groups(2).Index) & Regex.Replace(update.Groups(2).Value, "N?" & StringLiteral & "|(\[?\w+\]?)(\s*=\s*)(N?" & StringLiteral & ")",
+                Function(m) If(m.Groups(1).Success, m.Groups(1).Value & m.Groups(2).Value & bind(m.Groups(1).Value, m.Groups(3).Value), m.Value), RegexOptions.IgnoreCase)
+        End If
+        values = typed
+        Return statement
+    End Function
 
     ' The T-SQL subset this program and LINQ to SQL send, in SQLite's dialect.
     Private Function Translate(ByVal sql As String) As String
@@ -327,8 +360,8 @@ Public Class Engine
         Throw New InvalidOperationException("Incorrect syntax: unclosed parenthesis.")
     End Function
 
-    ' Splits at top-level separators outside quotes and parentheses: statements at ';' and blank
-    ' lines, or list items at the given character.
+    ' Splits at top-level separators outside quotes and parentheses: statements at ';', blank lines
+    ' and line breaks before a statement's first word, or list items at the given character.
     Private Shared Function SplitTopLevel(ByVal text As String, ByVal statements As Boolean, Optional ByVal separator As Char = ";"c) As List(Of String)
         Dim parts As New List(Of String)
         Dim depth As Integer = 0
@@ -340,7 +373,7 @@ Public Class Engine
             If quoted Then Continue For
             If c = "("c Then depth += 1
             If c = ")"c Then depth -= 1
-            Dim cut As Boolean = depth = 0 AndAlso (c = separator OrElse (statements AndAlso c = ChrW(10) AndAlso Regex.IsMatch(text.Substring(i + 1), "^[ \t\r]*\n")))
+            Dim cut As Boolean = depth = 0 AndAlso (c = separator OrElse (statements AndAlso c = ChrW(10) AndAlso StatementStart.IsMatch(text, i + 1)))
             If cut Then
                 parts.Add(text.Substring(start, i - start))
                 start = i + 1
@@ -434,7 +467,7 @@ Public Class Engine
         If TypeOf value Is Date Then Return DirectCast(value, Date)
         Dim text As String = value.ToString
         Dim d As Date
-        If Date.TryParseExact(text, {"yyyy-MM-dd HH:mm:ss.fff", "yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd"}, CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then Return d
+        If Date.TryParseExact(text, {"yyyy-MM-dd HH:mm:ss.fff", "yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd", "yyyyMMdd", "yyyyMMdd HH:mm:ss"}, CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then Return d
         If Date.TryParse(text, CultureInfo.CurrentCulture, DateTimeStyles.None, d) Then Return d
         Return Date.Parse(text, CultureInfo.InvariantCulture)
     End Function
