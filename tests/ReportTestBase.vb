@@ -49,13 +49,18 @@ Public MustInherit Class ReportTestBase
 
     ''' <summary>The report was marked sent, with one email queued for the requester.</summary>
     Protected Shared Function AssertSent(ByVal id As Integer) As DataRow
-        Assert.False(IsDBNull(StandIn.Query("SELECT LastSentDate FROM ReportParameters WHERE ID = @id", New SqlParameter("@id", id)).Rows(0)(0)))
+        Assert.True(IsSent(id))
         Dim emails As DataTable = StandIn.Query("SELECT * FROM ScheduledEmails")
         Assert.Equal(1, emails.Rows.Count)
         Dim email As DataRow = emails.Rows(0)
         Assert.Equal("boss@acme.test", email("Receipients"))
         Assert.Equal("HTML", CStr(email("Format")).Trim())
         Return email
+    End Function
+
+    ''' <summary>The report has its LastSentDate.</summary>
+    Protected Shared Function IsSent(ByVal id As Integer) As Boolean
+        Return Not IsDBNull(StandIn.Query("SELECT LastSentDate FROM ReportParameters WHERE ID = @id", New SqlParameter("@id", id)).Rows(0)(0))
     End Function
 
     ''' <summary>The rows of the workbook the email carries, header first.</summary>

@@ -1,4 +1,6 @@
 Imports System.Data.SqlClient
+Imports System.Globalization
+Imports System.Threading
 Imports CUBEOfflineReports
 
 ''' <summary>Each report type through RunReports, as the service runs it.</summary>
@@ -11,7 +13,7 @@ Public Class ReportTests
         StandIn.Execute("INSERT INTO ProductType (Name) VALUES ('Fax')")
         StandIn.Execute("INSERT INTO CommissionType (Name) VALUES ('Percentage')")
         StandIn.Execute("INSERT INTO Status (ID, Status) VALUES (1, 'Sent')")
-        For Each id In {1, 11, 16}
+        For Each id In {1, 9, 11, 14, 16}
             StandIn.Execute("INSERT INTO Product (ID, Name, ProductTypeID, CommissionTypeID) VALUES (@id, @name, 1, 1)", New SqlParameter("@id", id), New SqlParameter("@name", "P" & id))
             StandIn.Execute("INSERT INTO ProductLevel (ProductID, LevelID, Commission, SubCommission) VALUES (@id, 1, 0.2, 0.1)", New SqlParameter("@id", id))
         Next
@@ -74,6 +76,16 @@ Public Class ReportTests
         Assert.Equal({"SUB", "Minimum Billing", "21.00"}, Sheet(AssertSent(id))(1))
     End Sub
 
+    <Fact>
+    Public Sub BillingWithANullMinimumBillsTheUsageAlone()
+        StandIn.Execute("UPDATE Company SET MinimumBilling = NULL")
+        AddMembers("ACME", 2)
+        AddFax(1, 1, False, 3, 25D)
+        Dim rows = Run(AddReport("Billing", 1))
+        Assert.Equal({"ACME", "Minimum Billing", "0"}, rows(1))
+        Assert.Equal({"ACME", "Usage", "25.00"}, rows(2))
+    End Sub
+
     <Theory>
     <InlineData("Inbound minutes", 2)>
     <InlineData("Outbound minutes", 2)>
@@ -84,6 +96,14 @@ Public Class ReportTests
             AddFax(company, 1, False, 3, 1D)
         Next
         Assert.Equal(faxes + 1, Run(AddReport(type, 1, subCompanies:=True)).Count)
+    End Sub
+
+    <Fact>
+    Public Sub ItemizedBillingWithSubCompaniesGivesEachFaxItsCompanysReference()
+        AddFax(1, 1, False, 3, 1D)
+        AddFax(2, 1, False, 3, 1D, "SUB")
+        Dim rows = Run(AddReport("Itemized Billing", 1, subCompanies:=True))
+        Assert.Equal({"Acme/R1", "Sub/R2"}, rows.Skip(1).Select(Function(r) r(rows(0).IndexOf("CompanyName")) & "/" & r(rows(0).IndexOf("ReferenceNumber"))).OrderBy(Function(l) l))
     End Sub
 
     <Fact>
@@ -122,6 +142,17 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub Outbound087FaxesFillThe087Columns()
+        AddFax(1, 14, False, 6, 1D)
+        Dim rows = Run(AddReport("Outbound minutes", 1))
+        Assert.Equal("6", rows(1)(rows(0).IndexOf("_087Minutes")))
+        StandIn.Execute("DELETE FROM ScheduledEmails")
+        AddFax(2, 9, False, 4, 1D, "SUB")
+        rows = Run(AddReport("Outbound minutes", 1, subCompanies:=True))
+        Assert.Equal({"4", "6"}, rows.Skip(1).Select(Function(r) r(rows(0).IndexOf("_087Minutes"))).OrderBy(Function(m) m))
+    End Sub
+
+    <Fact>
     Public Sub AgentCommissionHasOwnAndSubCommissionLines()
         StandIn.Execute("UPDATE Company SET DateCreated = @d", New SqlParameter("@d", New Date(2020, 1, 1)))
         AddFax(1, 1, False, 10, 1D)
@@ -129,6 +160,22 @@ Public Class ReportTests
         Dim rows = Run(AddReport("Agent Commission", 1))
         Dim lines = rows.Skip(1).Select(Function(r) r(rows(0).IndexOf("Name")) & "/" & r(rows(0).IndexOf("CompanyName")) & "/" & r(rows(0).IndexOf("Minutes"))).OrderBy(Function(l) l)
         Assert.Equal({"Acme/Own Commission/10", "Acme/Sub-Commission/20", "Sub/Own Commission/20"}, lines)
+    End Sub
+
+    <Fact>
+    Public Sub CommissionLinesKeepTheirFiguresAndTheirOwnRates()
+        StandIn.Execute("UPDATE Company SET DateCreated = @d", New SqlParameter("@d", New Date(2020, 1, 1)))
+        StandIn.Execute("INSERT INTO CommissionType (Name) VALUES ('Base')")
+        StandIn.Execute("INSERT INTO Product (ID, Name, ProductTypeID, CommissionTypeID) VALUES (20, 'P20', 1, 2), (21, 'P21', NULL, NULL)")
+        StandIn.Execute("INSERT INTO ProductLevel (ProductID, LevelID, Commission, SubCommission) VALUES (20, 1, 20, 10), (21, 1, 20, 10)")
+        AddFax(2, 20, False, 5, 50D, "SUB")
+        AddFax(1, 21, False, 7, 1D)
+        Dim rows = Run(AddReport("Agent Commission", 1))
+        Dim column = Function(r As List(Of String), name As String) r(rows(0).IndexOf(name))
+        Dim subLine = rows.Single(Function(r) column(r, "Name") = "Acme" AndAlso column(r, "CompanyName") = "Sub-Commission")
+        Assert.Equal({"10", "5"}, {column(subLine, "Price"), column(subLine, "Commission")})
+        Dim untyped = rows.Single(Function(r) column(r, "Product") = "P21")
+        Assert.Equal("7", column(untyped, "Minutes"))
     End Sub
 
     <Fact>
@@ -221,11 +268,49 @@ Public Class ReportTests
         StandIn.Execute("UPDATE Company SET LevelID = 99, DateCreated = @d", New SqlParameter("@d", New Date(2020, 1, 1)))
         Dim id As Integer = AddReportAndRun("Agent Commission")
         Assert.Equal(0, StandIn.Query("SELECT * FROM ScheduledEmails").Rows.Count)
-        Assert.True(IsDBNull(StandIn.Query("SELECT LastSentDate FROM ReportParameters WHERE ID = @id", New SqlParameter("@id", id)).Rows(0)(0)))
+        Assert.False(IsSent(id))
     End Sub
 
-    Private Shared Function AddReportAndRun(ByVal type As String, Optional ByVal callRecords As Boolean = False) As Integer
-        Dim id As Integer = AddReport(type, 1, callRecords:=callRecords)
+    <Fact>
+    Public Sub ARowWithoutAReportIsNeitherSentNorStopsTheRun()
+        Dim first As Integer = AddReport("Error Log", 1)
+        Dim unknown As Integer = AddReport("Quarterly", 1)
+        Dim failed As Integer = AddReport("User list", 1)
+        StandIn.Execute("UPDATE ReportParameters SET EndDate = @end WHERE ID = @id", New SqlParameter("@end", Date.MaxValue.Date), New SqlParameter("@id", failed))
+        Dim last As Integer = AddReport("Error Log", 1)
+        Call New OfflineReports().RunReports()
+        Assert.Equal(2, StandIn.Query("SELECT * FROM ScheduledEmails").Rows.Count)
+        Assert.Equal({True, False, False, True}, {first, unknown, failed, last}.Select(AddressOf IsSent))
+    End Sub
+
+    <Fact>
+    Public Sub UsageWithSubCompaniesFailsWholeOnAFaxItCannotRead()
+        AddFax(1, 1, False, 3, 2.5D)
+        AddFax(2, 1, False, 4, 2.5D, "SUB")
+        StandIn.Execute("UPDATE Fax SET ToNumber = NULL WHERE CompanyID = 2")
+        Assert.False(IsSent(AddReportAndRun("Usage by company", subCompanies:=True)))
+    End Sub
+
+    <Theory>
+    <InlineData("Usage by company", False)>
+    <InlineData("Usage by company", True)>
+    <InlineData("Sales Person Commission", False)>
+    <InlineData("Agent Commission", False)>
+    Public Sub ADayFirstCultureReportsTheRequestedPeriod(ByVal type As String, ByVal subCompanies As Boolean)
+        StandIn.Execute("INSERT INTO SalesPerson (Name) VALUES ('Sam')")
+        StandIn.Execute("UPDATE Company SET SalesPersonID = 1, Target = 100, DateCreated = @d", New SqlParameter("@d", New Date(2020, 1, 1)))
+        AddFax(1, 1, False, 10, 20D)
+        Dim culture As CultureInfo = Thread.CurrentThread.CurrentCulture
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("en-GB")
+        Try
+            Assert.Equal(2, Run(AddReport(type, 1, subCompanies)).Count)
+        Finally
+            Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
+    Private Shared Function AddReportAndRun(ByVal type As String, Optional ByVal callRecords As Boolean = False, Optional ByVal subCompanies As Boolean = False) As Integer
+        Dim id As Integer = AddReport(type, 1, subCompanies, callRecords)
         Call New OfflineReports().RunReports()
         Return id
     End Function

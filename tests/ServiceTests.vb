@@ -60,4 +60,20 @@ Public Class ServiceTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ATickWhoseRunFailsStartsTheTimerAgain()
+        Using service As New HostedService
+            ConSettings.GetConnectionValues()
+            service.CrankTimer()
+            ConSettings.Ccnn = Nothing
+            Try
+                service.Tick()
+            Finally
+                ConSettings.Ccnn = StandIn.Cube
+            End Try
+            Assert.True(service.Timer.Enabled)
+            service.StopService()
+        End Using
+    End Sub
+
 End Class

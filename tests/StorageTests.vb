@@ -34,4 +34,15 @@ Public Class StorageTests
         Assert.Equal("jane", rows.Rows(1)("Username"))
     End Sub
 
+    <Fact>
+    Public Sub ErrorMessageThatCannotBeStoredIsLoggedInstead()
+        ConSettings.Ccnn = Nothing
+        Try
+            Dim unstored As New ErrorMessage("details", "message", StartDate)
+        Finally
+            ConSettings.Ccnn = StandIn.Cube
+        End Try
+        Assert.Equal(0, StandIn.Query("SELECT * FROM Error").Rows.Count)
+    End Sub
+
 End Class
