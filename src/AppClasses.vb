@@ -170,9 +170,9 @@ Public Class Users
     End Property
 
     ''' <summary>
-    ''' ID carries no IsPrimaryKey flag, so nothing in this mapping marks a key for the class.
+    ''' ID is the class's primary key, so LINQ to SQL tracks, saves and deletes its rows.
     ''' </summary>
-    <Column(Storage:="_ID")> _
+    <Column(Storage:="_ID", IsPrimaryKey:=True)> _
     Public Property ID() As System.Guid
         Get
             Return Me._ID

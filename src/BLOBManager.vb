@@ -25,14 +25,13 @@ Public Class BLOBManager
             ' fails before anything is inserted.
             Dim pArray As Array = ReadFileAsByteArray(filePath)
             Dim command As SqlCommand
-            Dim cn As SqlConnection
-                cn = New SqlConnection(connectionString)
+            Using cn As New SqlConnection(connectionString)
                 command = New SqlCommand("INSERT INTO BLOBS (ID, [BLOB]) VALUES (@BLOBID, @pArray)", cn)
                 command.Parameters.Add("@BLOBID", SqlDbType.Int).Value = blobid
                 command.Parameters.Add("@pArray", SqlDbType.Image).Value = pArray
                 cn.Open()
                 command.ExecuteNonQuery()
-                cn.Close()
+            End Using
 
         Catch ex As Exception
 

@@ -245,7 +245,7 @@ Partial Public Class MergeField
 			If (Me._Overridable.Equals(value) = false) Then
 				Me.SendPropertyChanging
 				Me._Overridable = value
-				Me.SendPropertyChanged("[Overridable]")
+				Me.SendPropertyChanged("Overridable")
 			End If
 		End Set
 	End Property

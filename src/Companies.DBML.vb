@@ -860,7 +860,7 @@ Public Class CoverPage
 		End Set
 	End Property
 	
-	<Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_CoverPage", DbType:="NVarChar(500)")>  _
+	<Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_CoverPage", Name:="CoverPage", DbType:="NVarChar(500)")>  _
 	Public Property av() As String
 		Get
 			Return Me._CoverPage
@@ -869,7 +869,7 @@ Public Class CoverPage
 			If (String.Equals(Me._CoverPage, value) = false) Then
 				Me.SendPropertyChanging
 				Me._CoverPage = value
-				Me.SendPropertyChanged("CoverPage")
+				Me.SendPropertyChanged("av")
 			End If
 			
 		End Set

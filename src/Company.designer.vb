@@ -912,7 +912,7 @@ Public Class Company
 				Else
 					Me._ParentID = Nothing
 				End If
-				Me.SendPropertyChanged("Company")
+				Me.SendPropertyChanged("ParentCompany")
 			End If
 		End Set
 	End Property

@@ -43,10 +43,12 @@ Partial Public Class OfflineReports
                                            Select New With {q.ID, q.ReportType, .CompanyID = CType(q.CompanyID, Long), q.StartDate, q.EndDate, q.SubCompanies, q.CallRecords, q.Name, p.Recurrence, q.UserID, q.UserEmail, q.Company.GroupCode}))
 
             For Each dr As DataRow In Reports.Rows
-                ' filename and CUBEWeb are class-level fields. They are reset here so values
-                ' from the previous row cannot leak into this report's path or email body.
+                ' filename and CUBEWeb are class-level fields, and ReportComplete outlives the
+                ' row. They are reset here so values from the previous row cannot leak into this
+                ' report's path, email body or sent flag.
                 filename = String.Empty
                 CUBEWeb = False
+                ReportComplete = False
 
                 ' A new viewer is created for each row so that data sources and the report
                 ' path from an earlier report do not build up.
@@ -171,7 +173,7 @@ Partial Public Class OfflineReports
                                 viewer.LocalReport.SetParameters(New Microsoft.Reporting.WinForms.ReportParameter() {New Microsoft.Reporting.WinForms.ReportParameter("StartDate", dr("StartDate").ToString), (New Microsoft.Reporting.WinForms.ReportParameter("EndDate", (CType(dr("EndDate"), Date).AddDays(1).ToString)))})
                                 ReportComplete = True
                             Catch ex As Exception
-                                Dim errordetail As New Info(Now.ToString + " Path  - " + ReportFilesPath + "Report_UserList.rdlc" + "  User List failed for Report ID " & dr("ID") & vbCrLf & ex.Message & ex.StackTrace & vbCrLf & ex.InnerException.Message)
+                                Dim errordetail As New Info(Now.ToString + " Path  - " + ReportFilesPath + "Report_UserList.rdlc" + "  User List failed for Report ID " & dr("ID") & vbCrLf & ex.Message & ex.StackTrace & vbCrLf & ex.InnerException?.Message)
                                 ReportComplete = False
                                 GoTo LetscontinueEmail
                             End Try
@@ -227,10 +229,10 @@ Partial Public Class OfflineReports
 
                     ' This records failures outside the per-type handlers on the
                     ' ReportParameter row. LastSentDate stays empty, so the report is retried.
-                    Dim errordetail As New Info(Now.ToString + "  Report Selection Error " + ex.Message + ex.InnerException.Message)
+                    Dim errordetail As New Info(Now.ToString + "  Report Selection Error " + ex.Message + ex.InnerException?.Message)
                     Dim error1 As ReportParameter = (From rep In db.ReportParameters
                                                      Where rep.ID = CInt(dr("ID"))).First
-                    error1.ErrorDetail = Now() + " " + ex.Message + ex.InnerException.Message
+                    error1.ErrorDetail = Now() + " " + ex.Message + ex.InnerException?.Message
                     db.SubmitChanges()
 
                 End Try
@@ -271,8 +273,8 @@ LetscontinueEmail:
                                     ' from an earlier report are not reused.
                                     m_streams = New List(Of Stream)()
                                     Dim s As Stream = create(ErrorData, viewer)
-                                    ' The viewer is disposed only on the render branch, after
-                                    ' the stream it produced.
+                                    ' The viewer is disposed after the stream it produced, and
+                                    ' again at the end of the row for every other path.
                                     s.Dispose()
                                     viewer.Dispose()
                                 End If
@@ -291,10 +293,10 @@ LetscontinueEmail:
                         Catch ioex As IOException
                             ' A failed write clears ReportComplete. No email is queued and
                             ' LastSentDate stays empty.
-                            Dim errorcount As New Info(Now.ToString + "  IO Error write failed " + ioex.Message + vbCrLf + ioex.InnerException.Message + ioex.StackTrace)
+                            Dim errorcount As New Info(Now.ToString + "  IO Error write failed " + ioex.Message + vbCrLf + ioex.InnerException?.Message + ioex.StackTrace)
                             ReportComplete = False
                         Catch ex As Exception
-                            Dim errorcount As New Info(Now.ToString + "  File write failed " + ex.Message + vbCrLf + ex.InnerException.Message + ex.StackTrace)
+                            Dim errorcount As New Info(Now.ToString + "  File write failed " + ex.Message + vbCrLf + ex.InnerException?.Message + ex.StackTrace)
                             ReportComplete = False
                         End Try
                     End If
@@ -348,6 +350,9 @@ LetscontinueEmail:
                         Catch ex As Exception
 
                             Dim errordetail2 As New Info(Now.ToString + "  Scheduled Email Save Error " + ex.Message + ex.StackTrace)
+                            ' A new context drops the failed insert and LastSentDate, so the next
+                            ' rows can still be saved.
+                            db = New DBDataContext(Ccnn)
 
 
                         End Try
@@ -362,6 +367,7 @@ LetscontinueEmail:
                 Catch ex As Exception
                     Dim errorcount As New Info(Now.ToString + "  General Report Selection Error " + ex.Message + ex.StackTrace)
                 End Try
+                viewer.Dispose()
 
             Next
 

@@ -63,6 +63,7 @@ Partial Public Class OfflineReports
                         CUBEWeb = True
 
                     Catch ex As Exception
+                        Dim inf As New Info(Now.ToString & "  Report Move Failure " & ex.Message & ex.StackTrace)
                     End Try
                 Catch ex As Exception
                     Dim inf As New Info(Now.ToString & "  Impersonation Error " & ex.Message & ex.StackTrace)
@@ -112,7 +113,7 @@ Partial Public Class OfflineReports
                     Dim arr As Object() 'store row values in an array
                     arr = dr.ItemArray
                     For ItemCounter = 0 To UBound(arr)
-                        writer.Write("""" & arr(ItemCounter).ToString & """" + ",")
+                        writer.Write("""" & arr(ItemCounter).ToString.Replace("""", """""") & """" + ",")
                     Next
                     writer.Write(vbNewLine)
                 Next
@@ -124,6 +125,7 @@ Partial Public Class OfflineReports
 
         Catch ex As Exception
             Dim inf As New Info(Now.ToString & "  Convert to CSV Error " & ex.Message & ex.StackTrace)
+            Throw
 
         Finally
             writer.Flush()
@@ -151,13 +153,17 @@ Partial Public Class OfflineReports
             bytes = r.LocalReport.Render("Excel", Nothing, mimeType, encoding, extension, streamids, warnings)
             '**Create Stream 
         Catch ex As Exception
-            Dim innerException As String = ex.InnerException.ToString
+            Dim innerException As String = ex.InnerException?.ToString
             innerException = innerException
+            Throw
         End Try
         filename = filename + ".xls"
         Dim fs As New FileStream(ConSettings.OffineExcelPath + "\" + filename, FileMode.Create)
-        fs.Write(bytes, 0, bytes.Length)
-        fs.Close()
+        Try
+            fs.Write(bytes, 0, bytes.Length)
+        Finally
+            fs.Close()
+        End Try
         Me.m_streams.Add(fs)
         Return fs
 
@@ -173,6 +179,7 @@ Partial Public Class OfflineReports
             Return stream
         Catch ex As Exception
             Dim inf As New Info(Now.ToString & "  Create Stream  " & ex.Message & ex.StackTrace)
+            Throw
         End Try
     End Function
 

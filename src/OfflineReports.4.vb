@@ -19,13 +19,13 @@ Partial Public Class OfflineReports
             Dim retRecords As Object
 
             If SubCompanies = True Then
-                Dim ds As DataTable = SqlHelper.ExecuteDataset(ConSettings.Ccnn.ToString, CommandType.Text, "GetFaxesByAllCompany '" & iCompanyID & "','" & CDate(sStartDate) & "','" & CDate(sEndDate) & "'").Tables(0)
+                Dim ds As DataTable = SqlHelper.ExecuteDataset(ConSettings.Ccnn.ToString, CommandType.Text, "GetFaxesByAllCompany @CompanyID, @StartDate, @EndDate", New SqlParameter("@CompanyID", iCompanyID), New SqlParameter("@StartDate", CDate(sStartDate)), New SqlParameter("@EndDate", CDate(sEndDate))).Tables(0)
 
                 Dim row As DataRow
                 Dim usageRow As UsageRow
                 Dim x As Integer = 1
-                ' An exception on any row leaves this loop silently; rows added before it are
-                ' still returned.
+                ' An exception on any row is passed on, so the report fails whole as in the
+                ' single-company branch.
                 Try
                     For Each row In ds.Rows
 
@@ -57,13 +57,13 @@ Partial Public Class OfflineReports
                         x += 1
                     Next
                 Catch ex2 As Exception
-
+                    Throw
                 End Try
 
 
             Else
                 retRecords = db.GetFaxesByCompany(iCompanyID, CDate(sStartDate), CDate(sEndDate))
-                Dim ds As DataTable = SqlHelper.ExecuteDataset(ConSettings.Ccnn.ToString, CommandType.Text, "GetFaxesByCompany '" & iCompanyID & "','" & CDate(sStartDate) & "','" & CDate(sEndDate) & "'").Tables(0)
+                Dim ds As DataTable = SqlHelper.ExecuteDataset(ConSettings.Ccnn.ToString, CommandType.Text, "GetFaxesByCompany @CompanyID, @StartDate, @EndDate", New SqlParameter("@CompanyID", iCompanyID), New SqlParameter("@StartDate", CDate(sStartDate)), New SqlParameter("@EndDate", CDate(sEndDate))).Tables(0)
                 Dim row As DataRow
                 Dim usageRow As UsageRow
                 Dim x As Integer = 1
@@ -122,8 +122,8 @@ Partial Public Class OfflineReports
                 Dim minBilling As Nullable(Of Decimal) = (From c In db.Companies Where c.GroupCode = row.Company).Select(Function(q) q.MinimumBilling).First
                 'Minimum Billing calculations
                 MinMembers = SqlHelper.ExecuteScalar(ConSettings.RFcnn, CommandType.Text, "select count(*) as Counter from Users u, Groups g where u.GroupID = g.handle and (g.GroupID = @GroupID)", New SqlParameter("@GroupID", row.Company))
-                ' A null MinimumBilling fails the -1 test, so .Value below throws; the outer Catch
-                ' then logs and the function returns Nothing.
+                ' A null MinimumBilling fails the -1 test and is taken as no minimum, so only the
+                ' usage is billed.
                 If minBilling = -1 Then
                     'Get the minimum billing from the minimum billing table
                     Try
@@ -138,7 +138,7 @@ Partial Public Class OfflineReports
                     End Try
                 Else
                     ' Example: minimum 10.00 per member with 12 members gives 120.00.
-                    row.Cost = Math.Round(minBilling.Value * MinMembers, 2)
+                    row.Cost = Math.Round(minBilling.GetValueOrDefault * MinMembers, 2)
                 End If
                 dtBilling.Rows.Add(row)
 

@@ -17,7 +17,7 @@ Partial Public Class OfflineReports
 
         ' CDate throws on text that is not a date, and it reads the input with the current
         ' culture.
-        Dim ds As DataTable = SqlHelper.ExecuteDataset(conn, New TimeSpan(0, 10, 20), CommandType.Text, "GetSalesPersonCommission '" + CDate(sStartDate) + "', '" + CDate(sEndDate) + "'").Tables(0)
+        Dim ds As DataTable = SqlHelper.ExecuteDataset(conn, New TimeSpan(0, 10, 20), CommandType.Text, "GetSalesPersonCommission @StartDate, @EndDate", New SqlParameter("@StartDate", CDate(sStartDate)), New SqlParameter("@EndDate", CDate(sEndDate))).Tables(0)
 
         For Each dr As DataRow In ds.Rows
             Dim drNew As dsReports.GetSalesPersonCommissionRow = dsResults.NewRow()

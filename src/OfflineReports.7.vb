@@ -158,10 +158,9 @@ Partial Public Class OfflineReports
                                 drOutbound.CUGCommission = 0
                                 drOutbound.CUGCost = 0
 
-                            Case 9 'regular 087 minutes
-
-                            ' ProductID 14 maps to the _087 columns.
-                            Case 14
+                            ' ProductID 9 (regular 087 minutes) and ProductID 14 map to the _087
+                            ' columns.
+                            Case 9, 14
                                 drOutbound.PSTNMinutes = 0
                                 drOutbound.PSTNCommission = 0
                                 drOutbound.PSTNCost = 0
@@ -355,7 +354,8 @@ Partial Public Class OfflineReports
                             drOutbound.CUGCommission = 0
                             drOutbound.CUGCost = 0
 
-                        Case 15
+                        ' ProductID 14 maps to the _087 columns, commission included.
+                        Case 14
                             drOutbound.PSTNMinutes = 0
                             drOutbound.PSTNCommission = 0
                             drOutbound.PSTNCost = 0

@@ -74,10 +74,10 @@ Partial Public Class OfflineReports
                     drNew.Username = dr.Username
                     drNew.CompanyName = dr.CompanyName
                     Try
-                        ' This looks up the requested company, not the company on the row, so with
-                        ' sub-companies every row gets the parent's type and reference.
+                        ' This looks up the company on the row, so with sub-companies each row gets
+                        ' its own company's type and reference.
                         Dim y = general.ToDataTable((From q In mydb.CompanyTypes Join p In mydb.Companies On q.ID Equals p.CompanyTypeID
-                                        Where p.ID = iCompanyID
+                                        Where p.Name = dr.CompanyName
                                         Select Name = q.Name, Reference = p.Reference))
                         ' If the join finds nothing, Rows(0) throws. The inner catch logs it, and
                         ' the row is still added without the type and reference.
@@ -146,7 +146,7 @@ Public Class ErrorMessage
             myDB.Errors.InsertOnSubmit(myError)
             myDB.SubmitChanges()
         Catch ex As Exception
-            Dim Objerror As New ErrorMessage("10", ex.Message, Date.Now)
+            Dim Objerror As New Info(Now.ToString & "  Error Message Save Error " & ex.Message & ex.StackTrace)
         End Try
     End Sub
 End Class

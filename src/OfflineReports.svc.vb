@@ -24,7 +24,7 @@ Partial Public Class OfflineReports
         context.CommandTimeout = 9000
         Dim cn As String = ConSettings.Ccnn
         ' Both dates must parse with CDate, or this throws before any query runs.
-        Dim ds As DataTable = SqlHelper.ExecuteDataset(cn, New TimeSpan(1, 3, 20), Data.CommandType.Text, "GetMinutesAndCommissionByCompany " & iCompanyID & ", '" & CDate(sStartDate) & "', '" & CDate(sEndDate) & "'").Tables(0)
+        Dim ds As DataTable = SqlHelper.ExecuteDataset(cn, New TimeSpan(1, 3, 20), Data.CommandType.Text, "GetMinutesAndCommissionByCompany @CompanyID, @StartDate, @EndDate", New SqlParameter("@CompanyID", iCompanyID), New SqlParameter("@StartDate", CDate(sStartDate)), New SqlParameter("@EndDate", CDate(sEndDate))).Tables(0)
         Dim dCompanyTotalMinutes As Double
         Dim dCompanyTotalCommission As Double
         Dim dCompanyBase As Double
@@ -49,7 +49,7 @@ Partial Public Class OfflineReports
         For Each r As GetAllAgentsByCompanyResult In daC
             ' The agent's own total minutes (dTotalMinutes) drive the volume thresholds below.
             ' They are summed over all products, not per line.
-            Dim dsA As DataTable = SqlHelper.ExecuteDataset(cn, New TimeSpan(1, 3, 20), Data.CommandType.Text, "GetMinutesAndCommissionByCompany " & r.Id & ", '" & CDate(sStartDate) & "', '" & CDate(sEndDate) & "'").Tables(0)
+            Dim dsA As DataTable = SqlHelper.ExecuteDataset(cn, New TimeSpan(1, 3, 20), Data.CommandType.Text, "GetMinutesAndCommissionByCompany @CompanyID, @StartDate, @EndDate", New SqlParameter("@CompanyID", r.Id), New SqlParameter("@StartDate", CDate(sStartDate)), New SqlParameter("@EndDate", CDate(sEndDate))).Tables(0)
             Dim dTotalMinutes As Double
             Dim dTotalCommission As Double
             Dim dBase As Double
@@ -72,7 +72,7 @@ Partial Public Class OfflineReports
             ' report.
             Dim sLevelName As String = (From q In context.Levels Where q.ID = CInt(r.LevelID) Select q.Name).First
 
-            Dim dsAC As DataTable = SqlHelper.ExecuteDataset(cn, New TimeSpan(1, 3, 20), Data.CommandType.Text, "GetMinutesAndCommissionByThisCompany " & r.Id & ", '" & CDate(sStartDate) & "', '" & CDate(sEndDate) & "', " & r.LevelID).Tables(0)
+            Dim dsAC As DataTable = SqlHelper.ExecuteDataset(cn, New TimeSpan(1, 3, 20), Data.CommandType.Text, "GetMinutesAndCommissionByThisCompany @CompanyID, @StartDate, @EndDate, @LevelID", New SqlParameter("@CompanyID", r.Id), New SqlParameter("@StartDate", CDate(sStartDate)), New SqlParameter("@EndDate", CDate(sEndDate)), New SqlParameter("@LevelID", r.LevelID)).Tables(0)
 
             For Each row As DataRow In dsAC.Rows
 
@@ -169,10 +169,10 @@ Partial Public Class OfflineReports
 
             Next
             ' Sub-agent lines follow the same rules as own sales.
-            Dim dsC As DataTable = SqlHelper.ExecuteDataset(cn, New TimeSpan(1, 3, 20), Data.CommandType.Text, "GetChildMinutesAndCommissionByCompany " & r.Id & ", '" & CDate(sStartDate) & "', '" & CDate(sEndDate) & "'").Tables(0)
+            Dim dsC As DataTable = SqlHelper.ExecuteDataset(cn, New TimeSpan(1, 3, 20), Data.CommandType.Text, "GetChildMinutesAndCommissionByCompany @CompanyID, @StartDate, @EndDate", New SqlParameter("@CompanyID", r.Id), New SqlParameter("@StartDate", CDate(sStartDate)), New SqlParameter("@EndDate", CDate(sEndDate))).Tables(0)
             For Each row As DataRow In dsC.Rows
 
-                Dim dQPrice As Double = (From q In context.ProductLevels Where q.ProductID = CInt(row.Item(3)) And q.LevelID = CInt(r.LevelID) Select q.Commission).First
+                Dim dQPrice As Double = (From q In context.ProductLevels Where q.ProductID = CInt(row.Item(3)) And q.LevelID = CInt(r.LevelID) Select q.SubCommission).First
                 Dim rCom As dsReports.CommissionRow = datCOM.NewRow
                 Dim dMinutes As Double = 0
                 Dim dCommission As Double = 0
@@ -205,8 +205,8 @@ Partial Public Class OfflineReports
 
                 Try
                     rCom.Level = (From q In context.Levels Where q.ID = CInt(r.LevelID) Select q.Name).First
-                    ' Price shows the level's SubCommission, while type 2 commission above is
-                    ' computed from its Commission value.
+                    ' Price shows the level's SubCommission, the same rate that type 2 commission
+                    ' above is computed from.
                     rCom.Price = (From q In context.ProductLevels Where q.ProductID = CInt(row(3)) And q.LevelID = CInt(r.LevelID) Select q.SubCommission).First
                 Catch
                     rCom.Level = "3"

@@ -114,13 +114,13 @@ Partial Public Class OfflineReports
                 End Try
 
                 RunReports()
-                tCheck.Enabled = True
-                tCheck.Start()
             Catch ex As Exception
                 Dim information As Info = New Info(Now.ToString + "  Tick Routine Failure " + ex.Message + ex.StackTrace)
             End Try
         Finally
-            ' Runs whether the tick succeeded or failed.
+            ' Runs whether the tick succeeded or failed, so a failed run still starts the timer again.
+            tCheck.Enabled = True
+            tCheck.Start()
             GC.Collect()
         End Try
     End Sub

@@ -10,11 +10,12 @@ Namespace Microsoft.ApplicationBlocks.Data
         End Sub
 
         ''' <summary>Runs the command with the given timeout and returns its result sets.</summary>
-        Public Shared Function ExecuteDataset(ByVal connectionString As String, ByVal commandTimeout As TimeSpan, ByVal commandType As CommandType, ByVal commandText As String) As DataSet
+        Public Shared Function ExecuteDataset(ByVal connectionString As String, ByVal commandTimeout As TimeSpan, ByVal commandType As CommandType, ByVal commandText As String, ByVal ParamArray commandParameters() As SqlParameter) As DataSet
             Using cn As New SqlConnection(connectionString)
                 Using cmd As New SqlCommand(commandText, cn)
                     cmd.CommandType = commandType
                     cmd.CommandTimeout = CInt(commandTimeout.TotalSeconds)
+                    cmd.Parameters.AddRange(commandParameters)
                     Dim ds As New DataSet
                     Using da As New SqlDataAdapter(cmd)
                         da.Fill(ds)
@@ -24,8 +25,8 @@ Namespace Microsoft.ApplicationBlocks.Data
             End Using
         End Function
 
-        Public Shared Function ExecuteDataset(ByVal connectionString As String, ByVal commandType As CommandType, ByVal commandText As String) As DataSet
-            Return ExecuteDataset(connectionString, TimeSpan.FromSeconds(30), commandType, commandText)
+        Public Shared Function ExecuteDataset(ByVal connectionString As String, ByVal commandType As CommandType, ByVal commandText As String, ByVal ParamArray commandParameters() As SqlParameter) As DataSet
+            Return ExecuteDataset(connectionString, TimeSpan.FromSeconds(30), commandType, commandText, commandParameters)
         End Function
 
         ''' <summary>Runs the command and returns the first column of its first row.</summary>

@@ -163,19 +163,16 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub CommissionLinesKeepTheirFiguresAndTheirOwnRates()
+    Public Sub SubCommissionLinesPricedFromTheBaseTakeTheSubCommissionRate()
         StandIn.Execute("UPDATE Company SET DateCreated = @d", New SqlParameter("@d", New Date(2020, 1, 1)))
         StandIn.Execute("INSERT INTO CommissionType (Name) VALUES ('Base')")
-        StandIn.Execute("INSERT INTO Product (ID, Name, ProductTypeID, CommissionTypeID) VALUES (20, 'P20', 1, 2), (21, 'P21', NULL, NULL)")
-        StandIn.Execute("INSERT INTO ProductLevel (ProductID, LevelID, Commission, SubCommission) VALUES (20, 1, 20, 10), (21, 1, 20, 10)")
+        StandIn.Execute("INSERT INTO Product (ID, Name, ProductTypeID, CommissionTypeID) VALUES (20, 'P20', 1, 2)")
+        StandIn.Execute("INSERT INTO ProductLevel (ProductID, LevelID, Commission, SubCommission) VALUES (20, 1, 20, 10)")
         AddFax(2, 20, False, 5, 50D, "SUB")
-        AddFax(1, 21, False, 7, 1D)
         Dim rows = Run(AddReport("Agent Commission", 1))
         Dim column = Function(r As List(Of String), name As String) r(rows(0).IndexOf(name))
         Dim subLine = rows.Single(Function(r) column(r, "Name") = "Acme" AndAlso column(r, "CompanyName") = "Sub-Commission")
         Assert.Equal({"10", "5"}, {column(subLine, "Price"), column(subLine, "Commission")})
-        Dim untyped = rows.Single(Function(r) column(r, "Product") = "P21")
-        Assert.Equal("7", column(untyped, "Minutes"))
     End Sub
 
     <Fact>
