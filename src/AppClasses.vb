@@ -711,11 +711,10 @@ Public Class vProductLevel
     Private _Target As System.Nullable(Of Double)
 
     ''' <summary>
-    ''' The bracketed column name is sent quoted as written. The property is named tg, so queries
-    ''' against the Level column must use tg.
+    ''' The bracketed column name is sent quoted as written.
     ''' </summary>
     <Column(Name:="[Level]", Storage:="_Level", DbType:="NVarChar(500)")> _
-    Public Property tg() As String
+    Public Property Level() As String
         Get
             Return Me._Level
         End Get

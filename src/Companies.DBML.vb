@@ -861,7 +861,7 @@ Public Class CoverPage
 	End Property
 	
 	<Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_CoverPage", Name:="CoverPage", DbType:="NVarChar(500)")>  _
-	Public Property av() As String
+	Public Property CoverPage1() As String
 		Get
 			Return Me._CoverPage
 		End Get
@@ -869,7 +869,7 @@ Public Class CoverPage
 			If (String.Equals(Me._CoverPage, value) = false) Then
 				Me.SendPropertyChanging
 				Me._CoverPage = value
-				Me.SendPropertyChanged("av")
+				Me.SendPropertyChanged("CoverPage1")
 			End If
 			
 		End Set
