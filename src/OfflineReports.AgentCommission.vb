@@ -84,7 +84,6 @@ Partial Public Class OfflineReports
                 Dim dCommission As Double = 0
                 Dim dSeconds As Double = 0
                 Dim dPages As Double = 0
-                Dim sType As String = ""
                 Dim dBase1 As Double = 0
                 ' If a column fails to convert, values read before it keep their value and the
                 ' rest stay 0.
@@ -106,7 +105,6 @@ Partial Public Class OfflineReports
 
                 End Try
                 rCom.ID = CStr(r.Id)
-                Dim iAgentLevel As Integer = rCom.ID
                 rCom.Name = r.Name
                 rCom.CompanyName = "Own Commission"
                 ' First throws if the agent has no Companies row.
@@ -178,7 +176,6 @@ Partial Public Class OfflineReports
                 Dim dCommission As Double = 0
                 Dim dSeconds As Double = 0
                 Dim dPages As Double = 0
-                Dim sType As String = ""
                 Dim dBase2 As Double = 0
                 Try
                     dMinutes = CDbl(row(0))
@@ -192,7 +189,6 @@ Partial Public Class OfflineReports
                     dSeconds = CDbl(row(4))
                     dPages = CDbl(row(5))
 
-                    sType = ""
                     dBase2 = CDbl(row(6))
                 Catch
 

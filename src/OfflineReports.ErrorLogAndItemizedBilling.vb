@@ -1,5 +1,4 @@
 Imports System.ServiceProcess
-Imports ZipHelper
 Imports Microsoft.Reporting.WinForms
 Imports System.Configuration.Install
 Partial Public Class OfflineReports
@@ -17,23 +16,20 @@ Partial Public Class OfflineReports
                 ' CDate parses with the current culture, so the string format must match the
                 ' service account's locale.
                 Dim drList = mydb.GetAllErrorLogByCompany(iCompanyID, CDate(sStartDate), CDate(sEndDate)).ToList
-                Dim row = 1
                 For Each dr In drList
                     Dim drNew As dsReports.ErrorLogRow = DirectCast(dtErrorLog.NewRow, dsReports.ErrorLogRow)
                     drNew.Description = dr.Details
-                    ' The typed row column is a nullable Date, so the value is cast to match it.
-                    drNew._Date = DirectCast(dr.ErrorDate, Global.System.Nullable(Of Date))
+                    drNew._Date = dr.ErrorDate
                     drNew.User = dr.Username
                     drNew.Company = dr.Name
                     dtErrorLog.Rows.Add(drNew)
                 Next
             Else
                 Dim drList = mydb.GetErrorLogByCompany(iCompanyID, CDate(sStartDate), CDate(sEndDate)).ToList
-                Dim row = 1
                 For Each dr In drList
                     Dim drNew As dsReports.ErrorLogRow = DirectCast(dtErrorLog.NewRow, dsReports.ErrorLogRow)
                     drNew.Description = dr.Details
-                    drNew._Date = DirectCast(dr.ErrorDate, Global.System.Nullable(Of Date))
+                    drNew._Date = dr.ErrorDate
                     drNew.User = dr.Username
                     drNew.Company = dr.name
                     dtErrorLog.Rows.Add(drNew)
@@ -59,11 +55,10 @@ Partial Public Class OfflineReports
             Dim sCompany = (From q In mydb.Companies Where q.ID = iCompanyID Select q).First
             If SubCompanies Then
                 Dim drList = mydb.GetAllItemizedBillByCompany(iCompanyID, sCompany.GroupCode, CDate(sStartDate), CDate(sEndDate)).ToList
-                Dim rows As Integer = 1
                 For Each dr In drList
                     Dim drNew As dsReports.ItemizedBillRow = DirectCast(dtItemizing.NewRow(), dsReports.ItemizedBillRow)
                     drNew.Name = dr.Name
-                    drNew.DateSent = DirectCast(dr.DateSent, Global.System.Nullable(Of Date))
+                    drNew.DateSent = dr.DateSent
                     drNew.Direction = dr.Direction
                     drNew.Firstname = dr.Firstname
                     drNew.FromNumber = dr.FromNumber
@@ -76,13 +71,13 @@ Partial Public Class OfflineReports
                     Try
                         ' This looks up the company on the row, so with sub-companies each row gets
                         ' its own company's type and reference.
-                        Dim y = general.ToDataTable((From q In mydb.CompanyTypes Join p In mydb.Companies On q.ID Equals p.CompanyTypeID
+                        Dim typeAndReference = general.ToDataTable((From q In mydb.CompanyTypes Join p In mydb.Companies On q.ID Equals p.CompanyTypeID
                                         Where p.Name = dr.CompanyName
                                         Select Name = q.Name, Reference = p.Reference))
                         ' If the join finds nothing, Rows(0) throws. The inner catch logs it, and
                         ' the row is still added without the type and reference.
-                        drNew.CompanyTypeName = y.Rows(0).Item("Name")
-                        drNew.ReferenceNumber = y.Rows(0).Item("Reference")
+                        drNew.CompanyTypeName = typeAndReference.Rows(0).Item("Name")
+                        drNew.ReferenceNumber = typeAndReference.Rows(0).Item("Reference")
                     Catch ex As Exception
                         Dim objInfo As New Info(DateTime.Now.ToString & "  Itemized Billing Error " & ex.Message & ex.StackTrace)
                     End Try
@@ -94,7 +89,7 @@ Partial Public Class OfflineReports
                 For Each dr In drList
                     Dim drNew As dsReports.ItemizedBillRow = DirectCast(dtItemizing.NewRow(), dsReports.ItemizedBillRow)
                     drNew.Name = dr.Name
-                    drNew.DateSent = DirectCast(dr.DateSent, Global.System.Nullable(Of Date))
+                    drNew.DateSent = dr.DateSent
                     drNew.Direction = dr.Direction
                     drNew.Firstname = dr.Firstname
                     drNew.FromNumber = dr.FromNumber
@@ -102,11 +97,11 @@ Partial Public Class OfflineReports
                     drNew.Pages = dr.Pages
                     drNew.Price = dr.Price
                     Try
-                        Dim y = general.ToDataTable((From q In mydb.CompanyTypes Join p In mydb.Companies On q.ID Equals p.CompanyTypeID
+                        Dim typeAndReference = general.ToDataTable((From q In mydb.CompanyTypes Join p In mydb.Companies On q.ID Equals p.CompanyTypeID
                                         Where p.ID = iCompanyID
                                         Select Name = q.Name, Reference = p.Reference))
-                        drNew.CompanyTypeName = y.Rows(0).Item("Name")
-                        drNew.ReferenceNumber = y.Rows(0).Item("Reference")
+                        drNew.CompanyTypeName = typeAndReference.Rows(0).Item("Name")
+                        drNew.ReferenceNumber = typeAndReference.Rows(0).Item("Reference")
                     Catch ex As Exception
                         Dim objInfo As New Info(DateTime.Now.ToString & "  Itemized Billing Error " & ex.Message & ex.StackTrace)
                     End Try

@@ -133,7 +133,7 @@ Partial Public Class OfflineReports
         End Try
     End Sub
 
-    Private Function create(ByVal dt As DataTable, ByVal r As ReportViewer) As Stream
+    Private Function RenderExcel(ByVal dt As DataTable, ByVal r As ReportViewer) As Stream
         Dim bytes As Byte()
         Dim rds As New ReportDataSource("Sales", dt)
 
@@ -153,8 +153,6 @@ Partial Public Class OfflineReports
             bytes = r.LocalReport.Render("Excel", Nothing, mimeType, encoding, extension, streamids, warnings)
             '**Create Stream 
         Catch ex As Exception
-            Dim innerException As String = ex.InnerException?.ToString
-            innerException = innerException
             Throw
         End Try
         filename = filename + ".xls"
@@ -170,7 +168,6 @@ Partial Public Class OfflineReports
     End Function
     Private Function CreateStream(ByVal name As String, ByVal fileNameExtension As String, ByVal encoding As System.Text.Encoding, ByVal mimeType As String, ByVal willSeek As Boolean) As System.IO.Stream
         Try
-            Dim r1 As New ReportViewer
             filename = filename + "." + fileNameExtension
             Dim stream As Stream
             stream = New FileStream(ConSettings.OffineExcelPath + "\" + filename, FileMode.Create)
@@ -215,10 +212,10 @@ Partial Public Class OfflineReports
                     myrow.Email = user.Email
                     myrow.FaxNumber = user.Fax
                     myrow.IsAdministrator = 0
-                    myrow.Name = CType(user.Firstname & " " & user.Surname, String)
+                    myrow.Name = user.Firstname & " " & user.Surname
                     If rolecheck(UserID, "PrirenexAdministrators") = True Then
-                        myrow.Username = CType(user.Username, String)
-                        myrow.Password = CType(user.password, String)
+                        myrow.Username = user.Username
+                        myrow.Password = user.password
                     Else
                         myrow.Username = ""
                         myrow.Password = ""
@@ -234,10 +231,10 @@ Partial Public Class OfflineReports
                     myrow.Email = user.Email
                     myrow.FaxNumber = user.Fax
                     myrow.IsAdministrator = 0
-                    myrow.Name = CType(user.Firstname & " " & user.Surname, String)
+                    myrow.Name = user.Firstname & " " & user.Surname
                     If rolecheck(UserID, "PrirenexAdministrators") = True Then
-                        myrow.Username = CType(user.Username, String)
-                        myrow.Password = CType(user.password, String)
+                        myrow.Username = user.Username
+                        myrow.Password = user.password
                     Else
                         myrow.Username = ""
                         myrow.Password = ""

@@ -1,7 +1,6 @@
 #Region "Imports"
 Imports Microsoft.ApplicationBlocks.Data
 Imports System.Data.SqlClient
-Imports CUBEOfflineReports.ZipClass
 Imports System.Threading.ThreadPool
 #End Region
 
@@ -23,14 +22,12 @@ Partial Public Class OfflineReports
         db.CommandTimeout = 9000
         Try
             Dim drOutbound As dsReports.OutboundRow
-            Dim i As Integer
 
             ' The sub-company path returns from inside this block, so GetFaxesByCompany runs only
             ' when SubCompanies is False.
             If SubCompanies = True Then
                 Dim result = db.GetFaxesByAllCompany(iCompanyID, CDate(sStartDate), CDate(sEndDate))
 
-                i = 1
                 For Each row As GetFaxesByAllCompanyResult In result
                     ' Rows where Received is True are skipped, so only faxes sent by the company
                     ' reach the report.
@@ -219,7 +216,6 @@ Partial Public Class OfflineReports
                         drOutbound.TotalCommission = 0
                         drOutbound.TotalCost = row.Cost
                         dtOutbound.Rows.Add(drOutbound)
-                        i = i + 1
                     End If
                 Next
                 ' AcceptChanges marks every added row Unchanged, so GetChanges on the returned
@@ -232,7 +228,6 @@ Partial Public Class OfflineReports
             ' returns FaxCommission, which the other result does not use.
             Dim res = db.GetFaxesByCompany(iCompanyID, CDate(sStartDate), CDate(sEndDate))
 
-            i = 1
             For Each row As GetFaxesByCompanyResult In res
                 ' As in the sub-company path, only faxes with Received False become rows.
                 If row.Received = False Then
@@ -413,7 +408,6 @@ Partial Public Class OfflineReports
                     drOutbound.TotalCommission = row.FaxCommission
                     drOutbound.TotalCost = row.Cost
                     dtOutbound.Rows.Add(drOutbound)
-                    i = i + 1
                 End If
             Next
 

@@ -17,7 +17,7 @@ Partial Public Class OfflineReports
     ''' own, and success is recorded through LastSentDate.
     ''' </summary>
     Public Sub RunReports()
-        Dim ErrorData As DataTable
+        Dim ReportData As DataTable
         ' This runs before Ccnn is read to build the DataContext and before the company
         ' lookup.
         GetConnectionValues()
@@ -68,12 +68,12 @@ Partial Public Class OfflineReports
                                 ' Billing passes EndDate plus two days, while every other
                                 ' report passes EndDate plus one. For an EndDate of day 10,
                                 ' Billing gets day 12 and the others get day 11.
-                                ErrorData = GetBilling(dr("StartDate"), CType(dr("EndDate"), Date).AddDays(1).AddDays(1), dr("CompanyID"))
-                                ErrorData.TableName = "Billing"
+                                ReportData = GetBilling(dr("StartDate"), CType(dr("EndDate"), Date).AddDays(1).AddDays(1), dr("CompanyID"))
+                                ReportData.TableName = "Billing"
                                 viewer.LocalReport.ReportPath = ReportFilesPath + "Report_Billing.rdlc"
                                 ' The data source name must match the dataset name inside the
                                 ' .rdlc file, or rendering fails.
-                                viewer.LocalReport.DataSources.Add(New ReportDataSource("dsReports_Billing", ErrorData))
+                                viewer.LocalReport.DataSources.Add(New ReportDataSource("dsReports_Billing", ReportData))
                                 ReportComplete = True
                             Catch ex As Exception
                                 Dim errordetail As New Info(Now.ToString + "   Billing failed for Report ID " & dr("ID") & vbCrLf & ex.Message & ex.StackTrace)
@@ -92,10 +92,10 @@ Partial Public Class OfflineReports
                                 ' Adding one day makes the stored EndDate inclusive. The
                                 ' period runs up to midnight at the start of the following
                                 ' day.
-                                ErrorData = GetCommission(dr("StartDate"), CType(dr("EndDate"), Date).AddDays(1), dr("CompanyID"), dr("SubCompanies"))
-                                ErrorData.TableName = "Commission"
+                                ReportData = GetCommission(dr("StartDate"), CType(dr("EndDate"), Date).AddDays(1), dr("CompanyID"), dr("SubCompanies"))
+                                ReportData.TableName = "Commission"
                                 viewer.LocalReport.ReportPath = ReportFilesPath + "Report_Commission.rdlc"
-                                viewer.LocalReport.DataSources.Add(New ReportDataSource("dsReports_Commission", ErrorData))
+                                viewer.LocalReport.DataSources.Add(New ReportDataSource("dsReports_Commission", ReportData))
                                 ReportComplete = True
                             Catch ex As Exception
                                 Dim errordetail As New Info(Now.ToString + "  Agent Commission failed for Report ID " & dr("ID") & vbCrLf & ex.Message & ex.StackTrace)
@@ -106,10 +106,10 @@ Partial Public Class OfflineReports
 
                         Case "Usage by company"
                             Try
-                                ErrorData = GetUsage(dr("StartDate"), CType(dr("EndDate"), Date).AddDays(1), dr("CompanyID"), dr("SubCompanies"), dr("CallRecords"))
-                                ErrorData.TableName = "Usage"
+                                ReportData = GetUsage(dr("StartDate"), CType(dr("EndDate"), Date).AddDays(1), dr("CompanyID"), dr("SubCompanies"), dr("CallRecords"))
+                                ReportData.TableName = "Usage"
                                 viewer.LocalReport.ReportPath = ReportFilesPath + "Report_Usage.rdlc"
-                                viewer.LocalReport.DataSources.Add(New ReportDataSource("dsReports_Usage", ErrorData))
+                                viewer.LocalReport.DataSources.Add(New ReportDataSource("dsReports_Usage", ReportData))
                                 ' StartDate and EndDate are passed as strings and must match
                                 ' parameters declared in the .rdlc. Billing and both
                                 ' commission reports set none.
@@ -123,10 +123,10 @@ Partial Public Class OfflineReports
 
                         Case "Inbound minutes"
                             Try
-                                ErrorData = GetInbound(dr("StartDate"), CType(dr("EndDate"), Date).AddDays(1), dr("CompanyID"), dr("SubCompanies"), dr("CallRecords"))
-                                ErrorData.TableName = "Inbound"
+                                ReportData = GetInbound(dr("StartDate"), CType(dr("EndDate"), Date).AddDays(1), dr("CompanyID"), dr("SubCompanies"), dr("CallRecords"))
+                                ReportData.TableName = "Inbound"
                                 viewer.LocalReport.ReportPath = ReportFilesPath + "Report_Inbound.rdlc"
-                                viewer.LocalReport.DataSources.Add(New ReportDataSource("dsReports_Inbound", ErrorData))
+                                viewer.LocalReport.DataSources.Add(New ReportDataSource("dsReports_Inbound", ReportData))
                                 viewer.LocalReport.SetParameters(New Microsoft.Reporting.WinForms.ReportParameter() {New Microsoft.Reporting.WinForms.ReportParameter("StartDate", dr("StartDate").ToString), (New Microsoft.Reporting.WinForms.ReportParameter("EndDate", (CType(dr("EndDate"), Date).AddDays(1).ToString)))})
                                 ReportComplete = True
                             Catch ex As Exception
@@ -138,10 +138,10 @@ Partial Public Class OfflineReports
 
                         Case "Sales Person Commission"
                             Try
-                                ErrorData = GetSalesPersonCommission(dr("StartDate"), CType(dr("EndDate"), Date).AddDays(1))
-                                ErrorData.TableName = "SalesPersonCommission"
+                                ReportData = GetSalesPersonCommission(dr("StartDate"), CType(dr("EndDate"), Date).AddDays(1))
+                                ReportData.TableName = "SalesPersonCommission"
                                 viewer.LocalReport.ReportPath = ReportFilesPath + "rptSalesPersonCommission.rdlc"
-                                viewer.LocalReport.DataSources.Add(New ReportDataSource("dsReports_SalesPersonCommission", ErrorData))
+                                viewer.LocalReport.DataSources.Add(New ReportDataSource("dsReports_SalesPersonCommission", ReportData))
                                 ReportComplete = True
                             Catch ex As Exception
                                 Dim errordetail As New Info(Now.ToString + "  Sales Person Commission failed for Report ID " & dr("ID") & vbCrLf & ex.Message & ex.StackTrace)
@@ -151,10 +151,10 @@ Partial Public Class OfflineReports
 
                         Case "Outbound minutes"
                             Try
-                                ErrorData = GetOutbound(dr("StartDate"), CType(dr("EndDate"), Date).AddDays(1), dr("CompanyID"), dr("SubCompanies"), dr("CallRecords"))
-                                ErrorData.TableName = "Outbound"
+                                ReportData = GetOutbound(dr("StartDate"), CType(dr("EndDate"), Date).AddDays(1), dr("CompanyID"), dr("SubCompanies"), dr("CallRecords"))
+                                ReportData.TableName = "Outbound"
                                 viewer.LocalReport.ReportPath = ReportFilesPath + "Report_Outbound.rdlc"
-                                viewer.LocalReport.DataSources.Add(New ReportDataSource("dsReports_Outbound", ErrorData))
+                                viewer.LocalReport.DataSources.Add(New ReportDataSource("dsReports_Outbound", ReportData))
                                 viewer.LocalReport.SetParameters(New Microsoft.Reporting.WinForms.ReportParameter() {New Microsoft.Reporting.WinForms.ReportParameter("StartDate", dr("StartDate").ToString), (New Microsoft.Reporting.WinForms.ReportParameter("EndDate", (CType(dr("EndDate"), Date).AddDays(1).ToString)))})
                                 ReportComplete = True
                             Catch ex As Exception
@@ -166,10 +166,10 @@ Partial Public Class OfflineReports
 
                         Case "User list"
                             Try
-                                ErrorData = GetUsers(dr("StartDate"), CType(dr("EndDate"), Date).AddDays(1), dr("CompanyID"), dr("SubCompanies"), dr("UserID").ToString)
-                                ErrorData.TableName = "Users"
+                                ReportData = GetUsers(dr("StartDate"), CType(dr("EndDate"), Date).AddDays(1), dr("CompanyID"), dr("SubCompanies"), dr("UserID").ToString)
+                                ReportData.TableName = "Users"
                                 viewer.LocalReport.ReportPath = ReportFilesPath + "Report_UserList.rdlc"
-                                viewer.LocalReport.DataSources.Add(New ReportDataSource("dsReports_Users", ErrorData))
+                                viewer.LocalReport.DataSources.Add(New ReportDataSource("dsReports_Users", ReportData))
                                 viewer.LocalReport.SetParameters(New Microsoft.Reporting.WinForms.ReportParameter() {New Microsoft.Reporting.WinForms.ReportParameter("StartDate", dr("StartDate").ToString), (New Microsoft.Reporting.WinForms.ReportParameter("EndDate", (CType(dr("EndDate"), Date).AddDays(1).ToString)))})
                                 ReportComplete = True
                             Catch ex As Exception
@@ -180,10 +180,10 @@ Partial Public Class OfflineReports
 
                         Case "Inactive Users"
                             Try
-                                ErrorData = GetInactive(dr("StartDate"), CType(dr("EndDate"), Date).AddDays(1), dr("CompanyID"), dr("SubCompanies"), dr("UserID").ToString)
-                                ErrorData.TableName = "Inactive"
+                                ReportData = GetInactive(dr("StartDate"), CType(dr("EndDate"), Date).AddDays(1), dr("CompanyID"), dr("SubCompanies"), dr("UserID").ToString)
+                                ReportData.TableName = "Inactive"
                                 viewer.LocalReport.ReportPath = ReportFilesPath + "Report_Inactive.rdlc"
-                                viewer.LocalReport.DataSources.Add(New ReportDataSource("dsReports_Users", ErrorData))
+                                viewer.LocalReport.DataSources.Add(New ReportDataSource("dsReports_Users", ReportData))
                                 viewer.LocalReport.SetParameters(New Microsoft.Reporting.WinForms.ReportParameter() {New Microsoft.Reporting.WinForms.ReportParameter("StartDate", dr("StartDate").ToString), (New Microsoft.Reporting.WinForms.ReportParameter("EndDate", (CType(dr("EndDate"), Date).AddDays(1).ToString)))})
                                 ReportComplete = True
                             Catch ex As Exception
@@ -194,10 +194,10 @@ Partial Public Class OfflineReports
 
                         Case "Error Log"
                             Try
-                                ErrorData = GetErrorLog(dr("StartDate"), CType(dr("EndDate"), Date).AddDays(1), dr("CompanyID"), dr("SubCompanies"))
-                                ErrorData.TableName = "Errors"
+                                ReportData = GetErrorLog(dr("StartDate"), CType(dr("EndDate"), Date).AddDays(1), dr("CompanyID"), dr("SubCompanies"))
+                                ReportData.TableName = "Errors"
                                 viewer.LocalReport.ReportPath = ReportFilesPath + "Report_ErrorLog.rdlc"
-                                viewer.LocalReport.DataSources.Add(New ReportDataSource("dsReports_ErrorLog", ErrorData))
+                                viewer.LocalReport.DataSources.Add(New ReportDataSource("dsReports_ErrorLog", ReportData))
                                 viewer.LocalReport.SetParameters(New Microsoft.Reporting.WinForms.ReportParameter() {New Microsoft.Reporting.WinForms.ReportParameter("StartDate", dr("StartDate").ToString), (New Microsoft.Reporting.WinForms.ReportParameter("EndDate", (CType(dr("EndDate"), Date).AddDays(1).ToString)))})
                                 ReportComplete = True
                             Catch ex As Exception
@@ -208,11 +208,11 @@ Partial Public Class OfflineReports
 
                         Case "Itemized Billing"
                             Try
-                                ErrorData = GetItemizedBilling(dr("StartDate"), CType(dr("EndDate"), Date).AddDays(1), dr("CompanyID"), dr("SubCompanies"))
-                                ErrorData.TableName = "ItemizedBilling"
+                                ReportData = GetItemizedBilling(dr("StartDate"), CType(dr("EndDate"), Date).AddDays(1), dr("CompanyID"), dr("SubCompanies"))
+                                ReportData.TableName = "ItemizedBilling"
 
                                 viewer.LocalReport.ReportPath = ReportFilesPath + "Report_ItemizedBilling.rdlc"
-                                viewer.LocalReport.DataSources.Add(New ReportDataSource("dsReports_ItemizedBill", ErrorData))
+                                viewer.LocalReport.DataSources.Add(New ReportDataSource("dsReports_ItemizedBill", ReportData))
                                 viewer.LocalReport.SetParameters(New Microsoft.Reporting.WinForms.ReportParameter() {New Microsoft.Reporting.WinForms.ReportParameter("StartDate", dr("StartDate").ToString), (New Microsoft.Reporting.WinForms.ReportParameter("EndDate", (CType(dr("EndDate"), Date).AddDays(1).ToString)))})
                                 ReportComplete = True
                             Catch ex As Exception
@@ -230,9 +230,9 @@ Partial Public Class OfflineReports
                     ' This records failures outside the per-type handlers on the
                     ' ReportParameter row. LastSentDate stays empty, so the report is retried.
                     Dim errordetail As New Info(Now.ToString + "  Report Selection Error " + ex.Message + ex.InnerException?.Message)
-                    Dim error1 As ReportParameter = (From rep In db.ReportParameters
+                    Dim request As ReportParameter = (From rep In db.ReportParameters
                                                      Where rep.ID = CInt(dr("ID"))).First
-                    error1.ErrorDetail = Now() + " " + ex.Message + ex.InnerException?.Message
+                    request.ErrorDetail = Now() + " " + ex.Message + ex.InnerException?.Message
                     db.SubmitChanges()
 
                 End Try
@@ -244,10 +244,10 @@ LetscontinueEmail:
                             ' An empty result writes no file, but ReportComplete stays True.
                             ' The requester still gets a "No records found" email with no
                             ' attachment.
-                            If ErrorData.Rows.Count > 0 Then
+                            If ReportData.Rows.Count > 0 Then
 
                                 Dim reportdataset As New DataSet
-                                reportdataset.Tables.Add(ErrorData)
+                                reportdataset.Tables.Add(ReportData)
                                 ' Date parts are not zero-padded. Day 5, hour 9 and minute 7
                                 ' become "597".
                                 filename = dr("ID") & "_" & dr("ReportType") & "Report_" & dr("Name") & "_" & System.DateTime.Now.Year _
@@ -272,7 +272,7 @@ LetscontinueEmail:
                                     ' The stream list is reset before each render so pages
                                     ' from an earlier report are not reused.
                                     m_streams = New List(Of Stream)()
-                                    Dim s As Stream = create(ErrorData, viewer)
+                                    Dim s As Stream = RenderExcel(ReportData, viewer)
                                     ' The viewer is disposed after the stream it produced, and
                                     ' again at the end of the row for every other path.
                                     s.Dispose()
@@ -293,10 +293,10 @@ LetscontinueEmail:
                         Catch ioex As IOException
                             ' A failed write clears ReportComplete. No email is queued and
                             ' LastSentDate stays empty.
-                            Dim errorcount As New Info(Now.ToString + "  IO Error write failed " + ioex.Message + vbCrLf + ioex.InnerException?.Message + ioex.StackTrace)
+                            Dim errordetail As New Info(Now.ToString + "  IO Error write failed " + ioex.Message + vbCrLf + ioex.InnerException?.Message + ioex.StackTrace)
                             ReportComplete = False
                         Catch ex As Exception
-                            Dim errorcount As New Info(Now.ToString + "  File write failed " + ex.Message + vbCrLf + ex.InnerException?.Message + ex.StackTrace)
+                            Dim errordetail As New Info(Now.ToString + "  File write failed " + ex.Message + vbCrLf + ex.InnerException?.Message + ex.StackTrace)
                             ReportComplete = False
                         End Try
                     End If
@@ -316,7 +316,7 @@ LetscontinueEmail:
 
                                 ' The period shown in the email ends at EndDate plus one day,
                                 ' the same bound the query used.
-                                body = If(ErrorData.Rows.Count = 0, "No records found for """ & dr("ReportType") & """ report  for the period " & CType(dr("StartDate"), Date).ToLongDateString & " to " &
+                                body = If(ReportData.Rows.Count = 0, "No records found for """ & dr("ReportType") & """ report  for the period " & CType(dr("StartDate"), Date).ToLongDateString & " to " &
                                                         (CType(dr("EndDate"), Date).AddDays(1).ToLongDateString) & ". Report generated on " & FormatDateTime(Now(), DateFormat.LongDate), _
                                                             ("Please find attached """ & dr("ReportType") & """ report  for the period " & CType(dr("StartDate"), Date).ToLongDateString & " to " &
                                                         (CType(dr("EndDate"), Date).AddDays(1).ToLongDateString) & ". Report generated on " & FormatDateTime(Now(), DateFormat.LongDate)))
@@ -324,7 +324,7 @@ LetscontinueEmail:
                             ' There is no attachment when the result has no rows or when
                             ' CUBEWeb is set. DBNull.Value.ToString gives an empty path in
                             ' that case.
-                            sc.FilePath = IIf(ErrorData.Rows.Count = 0 Or CUBEWeb = True, DBNull.Value.ToString, OffineExcelPath + "\" + filename)
+                            sc.FilePath = IIf(ReportData.Rows.Count = 0 Or CUBEWeb = True, DBNull.Value.ToString, OffineExcelPath + "\" + filename)
                             sc.Receipients = dr("Useremail")
                             sc.BodyText = body
 
@@ -342,9 +342,9 @@ LetscontinueEmail:
                             ' call, which LINQ to SQL wraps in a transaction. Either both are
                             ' stored or neither is, so a report is never marked sent without
                             ' its email.
-                            Dim error1 As ReportParameter = (From rep In db.ReportParameters
+                            Dim request As ReportParameter = (From rep In db.ReportParameters
                                                              Where rep.ID = CInt(dr("ID"))).First
-                            error1.LastSentDate = Now
+                            request.LastSentDate = Now
                             db.SubmitChanges()
 
                         Catch ex As Exception
@@ -360,12 +360,12 @@ LetscontinueEmail:
                 Catch ioex As IOException
                     ' Errors here only skip the current row. The loop continues with the next
                     ' due report.
-                    Dim errorcount As New Info(Now.ToString + "  File Save Error " + ioex.Message + ioex.StackTrace)
+                    Dim errordetail As New Info(Now.ToString + "  File Save Error " + ioex.Message + ioex.StackTrace)
                 Catch dbex As DataException
-                    Dim errorcount As New Info(Now.ToString + "  Database Save error " + dbex.Message + dbex.StackTrace)
+                    Dim errordetail As New Info(Now.ToString + "  Database Save error " + dbex.Message + dbex.StackTrace)
 
                 Catch ex As Exception
-                    Dim errorcount As New Info(Now.ToString + "  General Report Selection Error " + ex.Message + ex.StackTrace)
+                    Dim errordetail As New Info(Now.ToString + "  General Report Selection Error " + ex.Message + ex.StackTrace)
                 End Try
                 viewer.Dispose()
 
@@ -375,7 +375,7 @@ LetscontinueEmail:
         Catch ex As Exception
             ' Errors that reach this handler stop the whole run. Rows not yet processed wait
             ' for the next run.
-            Dim errorcount As New Info(Now.ToString + "  General Run Report Sub Routine Error " + ex.Message + ex.StackTrace)
+            Dim errordetail As New Info(Now.ToString + "  General Run Report Sub Routine Error " + ex.Message + ex.StackTrace)
 
         Finally
 

@@ -11,10 +11,6 @@ Partial Public Class OfflineReports
         Dim conn As String = ConSettings.Ccnn
 
         Dim dsResults As New dsReports.GetSalesPersonCommissionDataTable
-        Dim dbo As New DBDataContext(ConSettings.Ccnn)
-
-        dbo.CommandTimeout = 9000
-
         ' CDate throws on text that is not a date, and it reads the input with the current
         ' culture.
         Dim ds As DataTable = SqlHelper.ExecuteDataset(conn, New TimeSpan(0, 10, 20), CommandType.Text, "GetSalesPersonCommission @StartDate, @EndDate", New SqlParameter("@StartDate", CDate(sStartDate)), New SqlParameter("@EndDate", CDate(sEndDate))).Tables(0)

@@ -23,7 +23,6 @@ Partial Public Class OfflineReports
 
                 Dim row As DataRow
                 Dim usageRow As UsageRow
-                Dim x As Integer = 1
                 ' An exception on any row is passed on, so the report fails whole as in the
                 ' single-company branch.
                 Try
@@ -54,7 +53,6 @@ Partial Public Class OfflineReports
                             usageRow.ReferenceNumber = ""
                         End Try
                         dtUsage.Rows.Add(usageRow)
-                        x += 1
                     Next
                 Catch ex2 As Exception
                     Throw
@@ -66,7 +64,6 @@ Partial Public Class OfflineReports
                 Dim ds As DataTable = SqlHelper.ExecuteDataset(ConSettings.Ccnn.ToString, CommandType.Text, "GetFaxesByCompany @CompanyID, @StartDate, @EndDate", New SqlParameter("@CompanyID", iCompanyID), New SqlParameter("@StartDate", CDate(sStartDate)), New SqlParameter("@EndDate", CDate(sEndDate))).Tables(0)
                 Dim row As DataRow
                 Dim usageRow As UsageRow
-                Dim x As Integer = 1
                 For Each row In ds.Rows
                     usageRow = dtUsage.NewRow
                     usageRow.Commission = row("FaxCommission")
@@ -90,7 +87,6 @@ Partial Public Class OfflineReports
                         usageRow.ReferenceNumber = ""
                     End Try
                     dtUsage.Rows.Add(usageRow)
-                    x += 1
                 Next
 
             End If

@@ -3,12 +3,11 @@ Partial Public Class OfflineReports
 
     Private Function GetUsers(ByVal sStartDate As String, ByVal sEndDate As String, ByVal iCompanyID As Integer, ByVal SubCompanies As Boolean, ByVal UserID As String) As DataTable
         Dim dt As New dsReports.UsersDataTable
-        Dim myInstance As New DBDataContext(ConSettings.Ccnn)
-        myInstance.CommandTimeout = 90000
-        Dim r As Integer = 0
+        Dim db As New DBDataContext(ConSettings.Ccnn)
+        db.CommandTimeout = 90000
         Try
             If SubCompanies = True Then
-                For Each row As GetAllUsersByCompanyWithAccountTypesResult In myInstance.GetAllUsersByCompanyWithAccountTypes(iCompanyID)
+                For Each row As GetAllUsersByCompanyWithAccountTypesResult In db.GetAllUsersByCompanyWithAccountTypes(iCompanyID)
                     Dim newrow As dsReports.UsersRow = dt.NewRow
                     newrow.Cell = row.Phone
                     newrow.Company = row.Name
@@ -17,11 +16,10 @@ Partial Public Class OfflineReports
                     newrow.FaxNumber = row.Fax
                     newrow.IsAdministrator = row.Administrators
                     Try
-                        Dim test = (From q In myInstance.CompanyTypes Join p In myInstance.Companies On q.ID Equals p.CompanyTypeID Where p.ID = iCompanyID Select q.Name, p.Reference).ToDataTable
-                        newrow.CompanyTypeName = test.Rows(0)("Name")
-                        newrow.ReferenceNumber = test.Rows(0)("Reference")
+                        Dim typeAndReference = (From q In db.CompanyTypes Join p In db.Companies On q.ID Equals p.CompanyTypeID Where p.ID = iCompanyID Select q.Name, p.Reference).ToDataTable
+                        newrow.CompanyTypeName = typeAndReference.Rows(0)("Name")
+                        newrow.ReferenceNumber = typeAndReference.Rows(0)("Reference")
                     Catch ex As Exception
-                        Dim aaa As String = ex.Message.ToString
                     End Try
                     newrow.Name = row.Firstname & " " & row.Surname
                     If rolecheck(UserID, "PrirenexAdministrators") = True Then
@@ -36,13 +34,11 @@ Partial Public Class OfflineReports
                         newrow.Outbound = CBool(row.Outbound)
                         newrow.BulkFax = CBool(row.BulkFax)
                     Catch ex As Exception
-                        Dim aaa As String = ex.Message.ToString
                     End Try
-                    r += 1
                     dt.Rows.Add(newrow)
                 Next
             Else
-                For Each row As GetUsersByCompanyWithAccountTypesResult In myInstance.GetUsersByCompanyWithAccountTypes(iCompanyID)
+                For Each row As GetUsersByCompanyWithAccountTypesResult In db.GetUsersByCompanyWithAccountTypes(iCompanyID)
                     Dim newrow As dsReports.UsersRow = dt.NewRow
                     newrow.Cell = row.Phone
                     newrow.Company = row.Name
@@ -51,11 +47,10 @@ Partial Public Class OfflineReports
                     newrow.FaxNumber = row.Fax
                     newrow.IsAdministrator = row.Administrators
                     Try
-                        Dim test = (From q In myInstance.CompanyTypes Join p In myInstance.Companies On q.ID Equals p.CompanyTypeID Where p.ID = iCompanyID Select q.Name, p.Reference).ToDataTable
-                        newrow.CompanyTypeName = test.Rows(0)("Name")
-                        newrow.ReferenceNumber = test.Rows(0)("Reference")
+                        Dim typeAndReference = (From q In db.CompanyTypes Join p In db.Companies On q.ID Equals p.CompanyTypeID Where p.ID = iCompanyID Select q.Name, p.Reference).ToDataTable
+                        newrow.CompanyTypeName = typeAndReference.Rows(0)("Name")
+                        newrow.ReferenceNumber = typeAndReference.Rows(0)("Reference")
                     Catch ex As Exception
-                        Dim aaa As String = ex.Message.ToString
                     End Try
                     newrow.Name = row.Firstname & " " & row.Surname
                     If rolecheck(UserID, "PrirenexAdministrators") = True Then
@@ -70,9 +65,7 @@ Partial Public Class OfflineReports
                         newrow.Outbound = CBool(row.Outbound)
                         newrow.BulkFax = CBool(row.BulkFax)
                     Catch ex As Exception
-                        Dim aaa As String = ex.Message.ToString
                     End Try
-                    r += 1
                     dt.Rows.Add(newrow)
                 Next
             End If
@@ -86,12 +79,11 @@ Partial Public Class OfflineReports
 
     Private Function GetInbound(ByVal sStartDate As String, ByVal sEndDate As String, ByVal iCompanyID As Integer, ByVal SubCompanies As Boolean, ByVal CallRecords As Boolean) As DataTable
         Dim dt As New dsReports.InboundDataTable
-        Dim myInstance As New DBDataContext(ConSettings.Ccnn)
-        myInstance.CommandTimeout = 9000
+        Dim db As New DBDataContext(ConSettings.Ccnn)
+        db.CommandTimeout = 9000
         Try
             If SubCompanies = True Then
-                Dim ds = myInstance.GetFaxesByAllCompany(iCompanyID, CDate(sStartDate), CDate(sEndDate)).ToList
-                Dim r As Integer = 1
+                Dim ds = db.GetFaxesByAllCompany(iCompanyID, CDate(sStartDate), CDate(sEndDate)).ToList
                 For Each row As GetFaxesByAllCompanyResult In ds
                     If row.Received = True Then
                         Dim newrow As dsReports.InboundRow = dt.NewRow
@@ -123,12 +115,10 @@ Partial Public Class OfflineReports
                                 newrow._011Minutes = CInt(row.Minutes)
                         End Select
                         dt.Rows.Add(newrow)
-                        r += 1
                     End If
                 Next
             Else
-                Dim ds = myInstance.GetFaxesByCompany(iCompanyID, CDate(sStartDate), CDate(sEndDate))
-                Dim r As Integer = 1
+                Dim ds = db.GetFaxesByCompany(iCompanyID, CDate(sStartDate), CDate(sEndDate))
                 For Each row As GetFaxesByCompanyResult In ds
                     If row.Received = True Then
                         Dim newrow As dsReports.InboundRow = dt.NewRow
@@ -160,7 +150,6 @@ Partial Public Class OfflineReports
                                 newrow._011Minutes = CInt(row.Minutes)
                         End Select
                         dt.Rows.Add(newrow)
-                        r += 1
                     End If
                 Next
             End If
