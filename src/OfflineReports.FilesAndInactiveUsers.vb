@@ -149,12 +149,8 @@ Partial Public Class OfflineReports
         extension = Nothing
         encoding = Nothing
 
-        Try
-            bytes = r.LocalReport.Render("Excel", Nothing, mimeType, encoding, extension, streamids, warnings)
-            '**Create Stream 
-        Catch ex As Exception
-            Throw
-        End Try
+        bytes = r.LocalReport.Render("Excel", Nothing, mimeType, encoding, extension, streamids, warnings)
+        '**Create Stream 
         filename = filename + ".xls"
         Dim fs As New FileStream(ConSettings.OffineExcelPath + "\" + filename, FileMode.Create)
         Try

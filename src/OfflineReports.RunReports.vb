@@ -273,10 +273,9 @@ LetscontinueEmail:
                                     ' from an earlier report are not reused.
                                     m_streams = New List(Of Stream)()
                                     Dim s As Stream = RenderExcel(ReportData, viewer)
-                                    ' The viewer is disposed after the stream it produced, and
-                                    ' again at the end of the row for every other path.
+                                    ' The viewer is disposed at the end of the row, on every
+                                    ' path.
                                     s.Dispose()
-                                    viewer.Dispose()
                                 End If
 
                                 ' This reads the file at OffineExcelPath\filename, so

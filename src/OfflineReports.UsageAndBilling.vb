@@ -23,40 +23,34 @@ Partial Public Class OfflineReports
 
                 Dim row As DataRow
                 Dim usageRow As UsageRow
-                ' An exception on any row is passed on, so the report fails whole as in the
-                ' single-company branch.
-                Try
-                    For Each row In ds.Rows
+                For Each row In ds.Rows
 
-                        usageRow = dtUsage.NewRow
-                        ' Rows across sub-companies carry no commission, unlike the single-company
-                        ' branch.
-                        usageRow.Commission = 0
-                        usageRow.Company = row("Name")
-                        usageRow.Cost = row("Cost")
-                        usageRow.DateSent = row("DateSent")
-                        usageRow.EndDate = sEndDate
-                        usageRow.FromNumber = row("FromNumber")
-                        usageRow.Received = row("Received")
-                        usageRow.Seconds = row("Seconds")
-                        usageRow.Minutes = row("Minutes")
-                        usageRow.StartDate = sStartDate
-                        usageRow.Status = row("FaxStatus")
-                        usageRow.ToNumber = row("ToNumber")
-                        usageRow.Username = row("Username")
-                        usageRow.ShowCDR = CallRecords
-                        usageRow.CompanyTypeName = row("CompanyTypeName")
-                        ' A result set without a Reference column gets an empty reference.
-                        Try
-                            usageRow.ReferenceNumber = row("Reference")
-                        Catch ex As Exception
-                            usageRow.ReferenceNumber = ""
-                        End Try
-                        dtUsage.Rows.Add(usageRow)
-                    Next
-                Catch ex2 As Exception
-                    Throw
-                End Try
+                    usageRow = dtUsage.NewRow
+                    ' Rows across sub-companies carry no commission, unlike the single-company
+                    ' branch.
+                    usageRow.Commission = 0
+                    usageRow.Company = row("Name")
+                    usageRow.Cost = row("Cost")
+                    usageRow.DateSent = row("DateSent")
+                    usageRow.EndDate = sEndDate
+                    usageRow.FromNumber = row("FromNumber")
+                    usageRow.Received = row("Received")
+                    usageRow.Seconds = row("Seconds")
+                    usageRow.Minutes = row("Minutes")
+                    usageRow.StartDate = sStartDate
+                    usageRow.Status = row("FaxStatus")
+                    usageRow.ToNumber = row("ToNumber")
+                    usageRow.Username = row("Username")
+                    usageRow.ShowCDR = CallRecords
+                    usageRow.CompanyTypeName = row("CompanyTypeName")
+                    ' A result set without a Reference column gets an empty reference.
+                    Try
+                        usageRow.ReferenceNumber = row("Reference")
+                    Catch ex As Exception
+                        usageRow.ReferenceNumber = ""
+                    End Try
+                    dtUsage.Rows.Add(usageRow)
+                Next
 
 
             Else
